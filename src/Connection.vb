@@ -16,7 +16,7 @@ Module Connection
                 Using sr As New StreamReader(GetType(Connection).Assembly.GetManifestResourceStream("Miterel.schema.sql"))
                     db.Open()
                     For Each sql As String In sr.ReadToEnd.Split(";"c)
-                        If Trim(sql) <> "" Then
+                        If sql.Trim <> "" Then
                             Dim com As New OleDbCommand(sql, db)
                             com.ExecuteNonQuery()
                         End If

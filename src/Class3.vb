@@ -9,7 +9,7 @@ Partial Public Class Class3
     Private dst As New DataSet()
     Dim connstr As String = "server=server;UID=sa;pwd=;initial catalog=salesforce"
     Dim db As New OleDbConnection(Connection.ASConnection)
-    Dim dbserver As Object = New SqlConnection("Data Source=203.0.113.10,1433;Initial Catalog=SalesLogin;User Id=app_login;pwd=YOUR_PASSWORD;Network Library=DBMSSOCN")
+    Dim dbserver As Object
 
     Dim da1 As New OleDbDataAdapter
     Dim ds1 As New DataSet

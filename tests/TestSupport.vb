@@ -59,6 +59,11 @@ Public Module TestSupport
         Return shown
     End Function
 
+    ''' <summary>Raises a control's Click as a user's click does, also where the program keeps the control hidden or disabled.</summary>
+    Public Sub Press(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Lets the forms' timers and pending events run for a while.</summary>
     Public Sub Pump(ByVal milliseconds As Integer)
         Dim until As Date = Now.AddMilliseconds(milliseconds)

@@ -342,8 +342,5 @@ Public Class plnfrm
     End Sub
 
     Private Sub DataGridView1_CellMouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseMove
-        If e.ColumnIndex = 3 Then
-            DataGridView1.Rows(0).Cells(3).ToolTipText = "Jordan"
-        End If
     End Sub
 End Class

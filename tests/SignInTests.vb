@@ -70,6 +70,10 @@ Public Class SignInTests
         Assert.True(frmlogin.Visible)
         frmlogin.cmd_continue.PerformClick()
         Assert.True(frmlogin.Visible)
+        Assert.False(parent_form.Enabled)
+        ' Leaves the shared windows as the other tests expect them.
+        frmlogin.Hide()
+        parent_form.Enabled = True
     End Sub
 
     <Fact>

@@ -28,7 +28,6 @@ Partial Public Class mainform
     Private ds As New DataSet
     Private Dss1 As New DataSet
     Dim min As Boolean
-    Dim timer_en As Boolean
     Dim logincheck As Integer
     Public c As New Morell.GroupPanel.GroupPanel
     Dim flag As Integer = 1

@@ -1,0 +1,3 @@
+Public Class SplashScreen1
+
+End Class

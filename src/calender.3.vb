@@ -151,7 +151,7 @@ Partial Public Class calender
         End If
         ' lin_click reads this exact location back to find the cell, so changing these numbers
         ' means changing both tables.
-        lin.Location = New Point(x, y)
+        lin.Location = New Point(5 + ((x - 5) \ 94) * 115, y)
         DataGridView2.Controls.Add(lin)
         Return 0
     End Function
@@ -172,6 +172,7 @@ Partial Public Class calender
         Dim x As Integer
         Dim y As Integer
         x = link1.Location.X
+        x = 5 + ((x - 5) \ 115) * 94
         y = link1.Location.Y
         ' This reverses the table in create_link. A location that matches no entry leaves rowIndex
         ' and a1 at 0.
@@ -303,6 +304,7 @@ Partial Public Class calender
             a1 = 6
         End If
         ListBox1.Visible = True
+        Label8.Text = DataGridView2.Rows(rowIndex).Cells(a1).Value
         ' Dates are stored as month/day/year text, so this string must match the form written by
         ' the insert in Button6_Click.
         Label12.Text = Label10.Text & "/" & Label8.Text & "/" & Label11.Text
@@ -334,7 +336,7 @@ Partial Public Class calender
     ''' Saves the note editor. In "editmonth" mode it changes or removes note intNoteno. Otherwise
     ''' it adds a new note for the current grid cell.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If strOp = "editmonth" Then
             conn.ConnectionString = ASConnection
             textbox.Text = RichTextBox1.Text
@@ -437,7 +439,7 @@ Partial Public Class calender
     ''' <summary>
     ''' Hides the editor panel without saving anything.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Me.Panel1.SendToBack()
     End Sub
 

@@ -24,11 +24,11 @@ Partial Public Class calender
     Friend WithEvents Button12 As System.Windows.Forms.Button
 
 
-    Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
 
     End Sub
 
-    Private Sub DataGridView2_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView2_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView2.CellMouseClick
         txtrow.Text = DataGridView2.CurrentRow.Index
         txtcolumn.Text = DataGridView2.CurrentCell.ColumnIndex
     End Sub
@@ -49,7 +49,7 @@ Partial Public Class calender
         Panel1.BringToFront()
 
     End Sub
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If strOp = "editlist" Then
             Dim int1, int3 As Integer
             int1 = ListBox1.SelectedIndex
@@ -77,7 +77,7 @@ Partial Public Class calender
         End If
     End Sub
 
-    Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
         strOp = "editlist"
         RichTextBox1.Text = ListBox1.SelectedItem.ToString
         RichTextBox1.Focus()
@@ -85,7 +85,7 @@ Partial Public Class calender
 
     End Sub
 
-    Private Sub MonthCalendar1_DateSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs)
+    Private Sub MonthCalendar1_DateSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateSelected
 
         Dim prevDate As DateTime
         Dim mon As Integer
@@ -106,18 +106,18 @@ Partial Public Class calender
         gettm()
     End Sub
 
-    Private Sub MonthCalendar1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MonthCalendar1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MonthCalendar1.Validated
         Label32.Text = MonthCalendar1.SelectionEnd.Month.ToString()
     End Sub
 
-    Private Sub VScrollBar2_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
+    Private Sub VScrollBar2_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VScrollBar2.Scroll
 
         Dim x As Integer = VScrollBar2.Value
         DataGridView2.Location = New Point(-1, -x + 3)
 
     End Sub
 
-    Private Sub VScrollBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VScrollBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles VScrollBar2.ValueChanged
         Dim y As Integer
         Dim x As Integer
         x = DataGridView2.Location.X
@@ -131,10 +131,11 @@ Partial Public Class calender
         End If
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         If month1.Visible = True Then
             month1.BringToFront()
+            month1.months()
 
         Else
 
@@ -157,7 +158,7 @@ Partial Public Class calender
 
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If month1.Visible = True Then
             month1.BringToFront()
             month1.week()
@@ -182,7 +183,7 @@ Partial Public Class calender
 
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim cal As New calender
         If cal.Visible = True Then
             cal.BringToFront()
@@ -206,7 +207,7 @@ Partial Public Class calender
 
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         If month1.Visible = True Then
             month1.BringToFront()
             month1.eventss()

@@ -217,6 +217,155 @@ Partial Public Class calender
 
     End Function
 
+    Dim ds As New DataSet
+    Dim da As OleDb.OleDbDataAdapter
+    Dim link1 As LinkLabel
 
+    ''' <summary>
+    ''' Shows the current month with its notes; the editor panel stays behind the grid until a day
+    ''' is clicked.
+    ''' </summary>
+    Private Sub calender_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        conn = New OleDb.OleDbConnection(Connection.ASConnection)
+        DataGridView2.Rows.Add(6)
+        d = Today
+        getdate(d)
+        ai(getday(New Date(d.Year, d.Month, 1)))
+        getdata()
+        gettm()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the editor behind the grid. Joining the main window rebuilds the panel's window last,
+    ''' on top (Mono), so once that is done the panel is moved to the front and back again:
+    ''' SendToBack alone does nothing while the panel is already last in order.
+    ''' </summary>
+    Private Sub Panel1_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.HandleCreated
+        BeginInvoke(New MethodInvoker(Sub()
+                                          Panel1.BringToFront()
+                                          Panel1.SendToBack()
+                                      End Sub))
+    End Sub
+
+    ''' <summary>
+    ''' A click on a day cell opens the editor for a new note on that day. Label15 and Label4 keep
+    ''' the cell's row and column for Button6_Click.
+    ''' </summary>
+    Private Sub DataGridView2_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex < 0 OrElse DataGridView2(e.ColumnIndex, e.RowIndex).Value = "" Then Exit Sub
+        Label15.Text = e.RowIndex
+        Label4.Text = e.ColumnIndex
+        Label8.Text = DataGridView2(e.ColumnIndex, e.RowIndex).Value
+        Label20.Text = Label10.Text & "/" & Label8.Text & "/" & Label1.Text
+        strOp = ""
+        RichTextBox1.Text = ""
+        ListBox1.Visible = False
+        Panel1.BringToFront()
+        RichTextBox1.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Makes d's month the shown one: Label10 the month, Label1 and Label11 the year, Label8 the day.
+    ''' </summary>
+    Sub getdate(ByVal d As Date)
+        Label10.Text = d.Month
+        Label1.Text = d.Year
+        Label11.Text = d.Year
+        Label8.Text = d.Day
+        getmonth()
+    End Sub
+
+    ''' <summary>
+    ''' The weekday of d as the grid's column: 0 is Sunday, 6 is Saturday.
+    ''' </summary>
+    Function getday(ByVal d As Date) As Integer
+        Return d.DayOfWeek
+    End Function
+
+    ''' <summary>
+    ''' Writes the day numbers of the shown month into the grid, day 1 in column first of row 0.
+    ''' Cells outside the month are emptied.
+    ''' </summary>
+    Sub ai(ByVal first As Integer)
+        Dim last As Integer = Date.DaysInMonth(Label1.Text, Label10.Text)
+        For i As Integer = 0 To 41
+            Dim day As Integer = i - first + 1
+            If day >= 1 And day <= last Then
+                DataGridView2(i Mod 7, i \ 7).Value = day.ToString
+            Else
+                DataGridView2(i Mod 7, i \ 7).Value = ""
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Redraws the shown month's notes: the old boxes and links go, then each day gets a box for
+    ''' each of its three newest notes and a "more" link when it has more (lin_click lists the rest).
+    ''' </summary>
+    Sub getdata()
+        For i As Integer = DataGridView2.Controls.Count - 1 To 0 Step -1
+            If TypeOf DataGridView2.Controls(i) Is RichTextBox Or TypeOf DataGridView2.Controls(i) Is LinkLabel Then
+                DataGridView2.Controls(i).Dispose()
+            End If
+        Next
+        cmd = New OleDb.OleDbCommand("select noteno,perdate,notetext from daytab where month1=? and year1=? order by noteno desc", conn)
+        cmd.Parameters.AddWithValue("?", Label10.Text)
+        cmd.Parameters.AddWithValue("?", Label1.Text)
+        Dim notes As New DataTable
+        da = New OleDb.OleDbDataAdapter(cmd)
+        da.Fill(notes)
+        Dim first As Integer = getday(New Date(Label1.Text, Label10.Text, 1))
+        Dim count(31) As Integer
+        For Each row As DataRow In notes.Rows
+            Dim day As Integer = row("perdate")
+            Label15.Text = (first + day - 1) \ 7
+            Label4.Text = (first + day - 1) Mod 7
+            If count(day) < 3 Then
+                hieght = count(day) * 20
+                Label16.Text = row("notetext")
+                Label29.Text = row("noteno")
+                create_controlss(row("noteno"))
+            ElseIf count(day) = 3 Then
+                Label31.Text = "k"
+                create_controlss(day)
+            End If
+            count(day) += 1
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Marks today's cell when the shown month is the current one.
+    ''' </summary>
+    Sub gettm()
+        For Each row As DataGridViewRow In DataGridView2.Rows
+            For Each cell As DataGridViewCell In row.Cells
+                If Label10.Text = Today.Month.ToString And Label1.Text = Today.Year.ToString And cell.Value = Today.Day.ToString Then
+                    cell.Style.BackColor = Color.LightYellow
+                Else
+                    cell.Style.BackColor = Color.White
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes the shown month and year as the title.
+    ''' </summary>
+    Sub getmonth()
+        Label2.Text = MonthName(Label10.Text) & " " & Label1.Text
+    End Sub
+
+    ''' <summary>
+    ''' Puts the note just saved into its cell (Label17 row, Label18 column) below the day's earlier
+    ''' notes, hieght apart; the fourth becomes the "more" link. getdata then redraws the month.
+    ''' </summary>
+    Sub create_controlok(ByVal i As Integer)
+        If RichTextBox1.Text = "" Then Exit Sub
+        Label15.Text = Label17.Text
+        Label4.Text = Label18.Text
+        Label16.Text = RichTextBox1.Text
+        If hieght >= 60 Then Label31.Text = "k"
+        create_controlss(i)
+    End Sub
 
 End Class

@@ -6,12 +6,12 @@ Imports System.Collections.ObjectModel
 Namespace Global.Morell.GroupPanel
 
     Public Class TabPage
-        Friend ReadOnly Header As New Button
+        Friend ReadOnly Header As New Label
         Friend ReadOnly Body As New Panel
 
         Public Sub New(ByVal text As String)
             Header.Text = text
-            Header.FlatStyle = FlatStyle.Flat
+            Header.BorderStyle = BorderStyle.FixedSingle
             Header.TextAlign = ContentAlignment.MiddleLeft
         End Sub
 

@@ -149,8 +149,8 @@ Partial Public Class calender
             x = 569
             y = 480
         End If
-        ' lin_click reads this exact location back to find the cell, so changing these numbers
-        ' means changing both tables.
+        ' The table's x steps 94 apart; the link is moved onto the grid's 115-pixel columns, and
+        ' lin_click maps it back before reading the table, so both tables must change together.
         lin.Location = New Point(5 + ((x - 5) \ 94) * 115, y)
         DataGridView2.Controls.Add(lin)
         Return 0

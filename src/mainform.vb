@@ -956,7 +956,7 @@ Partial Public Class mainform
     End Sub
     '--------------------------------------------------------------- 
     Public Sub remindset()
-        If DataGridView2.RowCount > 1 Then
+        If DataGridView2.RowCount > 0 Then
             If DataGridView2.Rows(0).Cells(5).Value.ToString = "true" Then
                 Timer5.Interval = DataGridView2.Rows(0).Cells(3).Value * 1000 * 60
                 Timer5.Enabled = True
@@ -1080,7 +1080,7 @@ Partial Public Class mainform
     End Sub
     '----------------------------------------------------------------------------------------------------
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
-        If DataGridView2.RowCount > 1 Then
+        If DataGridView2.RowCount > 0 Then
             If DataGridView2.Rows(0).Cells(5).Value.ToString = "true" Then
                 Timer5.Interval = DataGridView2.Rows(0).Cells(3).Value * 1000 * 60
                 revar = 0

@@ -103,6 +103,8 @@ Public Class PlansTests
     <Fact>
     Public Sub BothExportButtonsWriteTheTitleColumnsAndEveryPlan()
         Dim list = OpenList()
+        ' plnfrm's Excel button lies inside its window, where a user can click it.
+        Assert.True(list.ClientRectangle.Contains(list.RectangleToClient(list.Button5.RectangleToScreen(list.Button5.ClientRectangle))))
         AddPlan(list, #5/10/2030 9:00:00 AM#, "a")
         AddPlan(list, #5/20/2030 10:00:00 AM#, "b")
         ' parent's Button3 is hidden by its designer, so its click is raised directly.

@@ -20,19 +20,7 @@ Public Class Logout
                 com = New OleDbCommand("update login2 set loginstatus = false", db)
                 com.ExecuteNonQuery()
 
-                parent_form.ShowInTaskbar = False
-                parent_form.Hide()
-                main_form.Show()
-                main_form.Size = New Size(195, 740)
-                main_form.TextBox1.Visible = False
-                main_form.panel_login.Visible = False
-                main_form.Panel2.Visible = False
-                main_form.Panel_image.Visible = True
-                main_form.loginpnl.Visible = True
-                main_form.GroupPanel1.Visible = False
-                main_form.ShowInTaskbar = False
-                main_form.BringToFront()
-                main_form.c.Hide()
+                showsignin()
 
             Catch ex As Exception
 

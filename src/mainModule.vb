@@ -58,4 +58,21 @@ Module mainModule
     Public dst As New DataSet
     Public reg As New Register
 
+    ''' <summary>Hides the main window and turns the sidebar back to its sign-in panel, as a logout does.</summary>
+    Public Sub showsignin()
+        parent_form.ShowInTaskbar = False
+        parent_form.Hide()
+        main_form.Show()
+        main_form.Size = New Size(195, 740)
+        main_form.TextBox1.Visible = False
+        main_form.panel_login.Visible = False
+        main_form.Panel2.Visible = False
+        main_form.Panel_image.Visible = True
+        main_form.loginpnl.Visible = True
+        main_form.GroupPanel1.Visible = False
+        main_form.ShowInTaskbar = False
+        main_form.BringToFront()
+        main_form.c.Hide()
+    End Sub
+
 End Module

@@ -2,8 +2,11 @@ Imports System.Reflection
 
 Public Class NotesTests
 
+    ''' <summary>A sidebar on a fresh database, with the main window shown as after sign-in (notes and reminders open inside it).</summary>
     Private Shared Function Sidebar() As mainform
         ResetDatabase()
+        parent_form.Enabled = True
+        parent_form.Show()
         Dim side As New mainform
         side.Show()
         Return side

@@ -60,8 +60,9 @@ Partial Public Class Class3
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return True
         Finally
-            con.Close()
+            db.Close()
         End Try
     End Function
 
@@ -90,8 +91,9 @@ Partial Public Class Class3
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return True
         Finally
-            con.Close()
+            db.Close()
         End Try
     End Function
     Public Function checkeid(ByVal user_eid As String, ByVal user_name As String) As Boolean
@@ -103,11 +105,15 @@ Partial Public Class Class3
                 db.Open()
             End If
             eid_com = New OleDbCommand()
-            eid_com = New OleDbCommand("Select emailid from login2 where UserName like ?", db)
+            eid_com = New OleDbCommand("Select emailid from login2 where UserName = ?", db)
             eid_com.Parameters.AddWithValue("@UserName", If(user_name, ""))
 
             str_id = ""
-            str_id = eid_com.ExecuteScalar
+            Dim found_id As Object = eid_com.ExecuteScalar
+            If found_id Is Nothing OrElse IsDBNull(found_id) Then
+                Return True
+            End If
+            str_id = CStr(found_id)
             str_id = str_id.TrimEnd
             If str_id <> user_eid Then
                 checkeid = True
@@ -117,8 +123,9 @@ Partial Public Class Class3
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return True
         Finally
-            con.Close()
+            db.Close()
         End Try
     End Function
 
@@ -144,6 +151,7 @@ Partial Public Class Class3
 
         Catch myex As Exception
             MessageBox.Show(myex.Message)
+        Finally
             db.Close()
         End Try
     End Function
@@ -164,6 +172,7 @@ Partial Public Class Class3
         da.SelectCommand = com
         ds1.Clear()
         da.Fill(ds1, "data")
+        db2.Close()
         Return ds1
     End Function
 
@@ -193,16 +202,17 @@ Partial Public Class Class3
             End If
         Catch myex As Exception
             MsgBox(myex.Message.ToString)
+        Finally
             db.Close()
 
         End Try
     End Function
 
     Public Function delete(ByVal sql As String, ByVal k As Integer) As Integer
+        Dim db As OleDbConnection = New OleDbConnection(Connection.ASConnection)
         Try
 
             Dim no As Integer = 0
-            Dim db As OleDbConnection = New OleDbConnection(Connection.ASConnection)
 
             If db.State = ConnectionState.Closed Then
                 db.Open()
@@ -226,6 +236,7 @@ Partial Public Class Class3
         Finally
 
             db.Close()
+            com.Parameters.Clear()
             com.Dispose()
         End Try
     End Function
@@ -256,6 +267,7 @@ Partial Public Class Class3
             End If
         Catch myex As Exception
             MsgBox(myex.Message.ToString)
+        Finally
             db2.Close()
         End Try
     End Function
@@ -269,10 +281,10 @@ Partial Public Class Class3
 
     End Function
     Public Function deleteall(ByVal sql As String) As Integer
+        Dim db As OleDbConnection = New OleDbConnection(Connection.ASConnection)
         Try
 
             Dim no As Integer = 0
-            Dim db As OleDbConnection = New OleDbConnection(Connection.ASConnection)
 
 
             If db.State = ConnectionState.Closed Then
@@ -283,7 +295,7 @@ Partial Public Class Class3
             com.CommandType = CommandType.Text
             no = com.ExecuteNonQuery()
 
-            If no > 1 Then
+            If no > 0 Then
                 Return no
             Else
                 Return 0

@@ -7,6 +7,9 @@ Public Class Form1
     Dim da As New SqlDataAdapter
     Dim ds As New DataSet
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        str1 = ""
+        str2 = ""
+        str3 = ""
         Try
             Dim cmd As New SqlCommand
             Dim sdr As SqlDataReader
@@ -24,7 +27,8 @@ Public Class Form1
             End While
             conn.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         Dim headerText, greetingText, thanksText, instructionsText, userNameText, passwordText, helpText As String
         Dim closingText, supportText, websiteText, addressLine1, addressLine2, phoneText As String

@@ -55,6 +55,8 @@ Partial Public Class mainform
 
             End Try
             End
+        Else
+            e.Cancel = True
         End If
     End Sub
 
@@ -226,8 +228,10 @@ Partial Public Class mainform
                     MsgBox("Internet Connection not  open", , "Desktop Rose")
                 End If
                 Dim adp As New SqlDataAdapter
-                adp = New SqlDataAdapter("select * from register", sConnection)
+                adp = New SqlDataAdapter("select * from register where email=@email", sConnection)
+                adp.SelectCommand.Parameters.AddWithValue("@email", uidtxt.Text)
                 adp.Fill(dd)
+                sConnection.Close()
                 If dd.Tables(0).Rows.Count > 0 Then
                     For i = 0 To dd.Tables(0).Rows.Count - 1
                         If uidtxt.Text = dd.Tables(0).Rows(i).Item(2) And pwdtxt.Text = dd.Tables(0).Rows(i).Item(8) Then
@@ -289,7 +293,7 @@ Partial Public Class mainform
 
                 MsgBox("Invalid user Name or password", , "Desktop Rose")
                 uidtxt.Focus()
-
+                c1.Close()
                 Exit Sub
 
             End If
@@ -304,6 +308,7 @@ Partial Public Class mainform
         Else
             loginstatus = sqlco.ExecuteScalar
         End If
+        c1.Close()
 
         Timer3.Enabled = True
         Timer4.Enabled = True
@@ -401,6 +406,7 @@ Partial Public Class mainform
                 Dim com As New OleDbCommand
                 com = New OleDbCommand("update login2 set loginstatus = true", c1)
                 com.ExecuteNonQuery()
+                c1.Close()
                 Timer_btn.Enabled = False
                 logincheck = 1
                 Me.Enabled = False
@@ -676,7 +682,7 @@ Partial Public Class mainform
     '----------------------------------------------------------------------
     Private Sub btn_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
         Me.Close()
-        End
+        If Not Me.Visible Then End
     End Sub
     '----------------------------------------------------------------------
     Private Sub btn_min_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_min.Click
@@ -1086,6 +1092,7 @@ Partial Public Class mainform
                 revar = 0
             Else
                 Timer5.Interval = 1000
+                revar = 1
             End If
         End If
 

@@ -17,6 +17,8 @@ Public Class parent
         ' End stops the whole application at once.
         If MsgBox("Are you sure you want to close Desktop Rose?", MsgBoxStyle.YesNo, "Exit") = MsgBoxResult.Yes Then
             End
+        Else
+            e.Cancel = True
         End If
 
     End Sub
@@ -171,9 +173,9 @@ Public Class parent
         parent_form.Visible = False
 
         Try
-            ' Shell looks only in the startup folder. A missing file raises an exception, which is
-            ' caught here.
-            Shell(Application.StartupPath & "\outlook.exe", AppWinStyle.MaximizedFocus)
+            ' The shell finds outlook.exe where it is installed. A missing program raises an
+            ' exception, which is caught here.
+            Process.Start(New ProcessStartInfo("outlook.exe") With {.WindowStyle = ProcessWindowStyle.Maximized})
         Catch ex As Exception
             MsgBox("Check whether Microsoft Outlook is installed in this system.", , "Desktop Rose")
         End Try
@@ -317,6 +319,7 @@ Public Class parent
 
         accda = New OleDbDataAdapter("Select * from login2", accdb)
         accda.Fill(accds)
+        accdb.Close()
         Try
             ' With no rows in login2, the boxes keep whatever they held.
             If accds.Tables(0).Rows.Count > 0 Then

@@ -52,4 +52,13 @@ Public Class ParentTests
         Assert.Equal({"Enter valid email address"}, shown)
         parent_form.PnlSharing.Visible = False
     End Sub
+
+    <Fact>
+    Public Sub ClosingTheMainWindowAnsweredNoKeepsItOpen()
+        ShowParent()
+        Dim shown As List(Of String) = Messages(Sub() parent_form.Close(), DialogResult.No)
+        Assert.Equal({"Are you sure you want to close Desktop Rose?"}, shown)
+        Assert.True(parent_form.Visible)
+        Assert.False(parent_form.IsDisposed)
+    End Sub
 End Class

@@ -100,36 +100,21 @@ Public Class SignInTests
     End Sub
 
     <Fact>
-    Public Sub MailMyPasswordReachesTheMailServer()
+    Public Sub MailMyPasswordSendsNothingWhenTheAccountLookupFails()
         ResetDatabase()
+        ' A mail server that turns each client away, so that a mail sent all the same fails at once.
         Dim server As New TcpListener(Net.IPAddress.Loopback, 25)
         server.Start()
-        Dim received As New Text.StringBuilder
-        Dim session = Threading.Tasks.Task.Run(
-            Sub()
-                Using client As TcpClient = server.AcceptTcpClient(), stream = client.GetStream(),
-                      reader As New IO.StreamReader(stream), writer As New IO.StreamWriter(stream) With {.AutoFlush = True, .NewLine = vbCrLf}
-                    writer.WriteLine("220 test")
-                    Dim line As String = reader.ReadLine()
-                    While line IsNot Nothing
-                        received.AppendLine(line)
-                        If line.ToUpper.StartsWith("DATA") Then
-                            writer.WriteLine("354 go")
-                            Do
-                                line = reader.ReadLine()
-                                received.AppendLine(line)
-                            Loop Until line = "."
-                            writer.WriteLine("250 ok")
-                        ElseIf line.ToUpper.StartsWith("QUIT") Then
-                            writer.WriteLine("221 bye")
-                            Exit While
-                        Else
-                            writer.WriteLine("250 ok")
-                        End If
-                        line = reader.ReadLine()
-                    End While
-                End Using
-            End Sub)
+        Dim connected As Boolean = False
+        Dim refuse = Threading.Tasks.Task.Run(Sub()
+                                                  Try
+                                                      Using client As TcpClient = server.AcceptTcpClient(), writer As New IO.StreamWriter(client.GetStream())
+                                                          connected = True
+                                                          writer.Write("421 closed" & vbCrLf)
+                                                      End Using
+                                                  Catch
+                                                  End Try
+                                              End Sub)
         Try
             Dim start As New Register
             start.Show()
@@ -137,13 +122,39 @@ Public Class SignInTests
             start.btnpassword.PerformClick()
             Dim mail As Form1 = Application.OpenForms.OfType(Of Form1).Last
             Assert.Equal("ann@example.com", mail.TextBox1.Text)
+            ' The account server is not here, so the lookup fails: that is said, and no mail goes out.
             Dim shown = Messages(Sub() mail.Button1.PerformClick())
-            Assert.True(session.Wait(10000))
-            Assert.Equal({"see your password in your mail account"}, shown.ToArray)
-            Assert.Contains("ann@example.com", received.ToString)
-            Assert.Contains("Your Password is Enclosed.", received.ToString)
+            Assert.Single(shown)
+            Assert.NotEqual("see your password in your mail account", shown(0))
+            Assert.False(connected)
         Finally
             server.Stop()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ChecksMatchOnlyTheExactUserAndFailClosed()
+        ResetDatabase()
+        Query("insert into login2 (username, Pass, EmailId) values ('annab@example.com', 'pw', 'annab@example.com')")
+        Query("insert into login2 (username, Pass, EmailId) values ('ann_b@example.com', 'pw', 'ann_b@example.com')")
+        Dim checks As New Class3
+        Dim shown = Messages(Sub()
+                                 Assert.False(checks.checkeid("ann_b@example.com", "ann_b@example.com"))
+                                 Assert.True(checks.checkeid("ann_b@example.com", "nobody@example.com"))
+                                 Query("drop table login2")
+                                 Assert.True(checks.checkuser("ann_b@example.com"))
+                                 Assert.True(checks.checkpwd("ann_b@example.com", "pw"))
+                                 Assert.True(checks.checkeid("ann_b@example.com", "ann_b@example.com"))
+                             End Sub)
+        Assert.Equal(3, shown.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheSidebarAnsweredNoKeepsItOpen()
+        Dim side As mainform = Sidebar("", "")
+        Dim shown = Messages(Sub() side.btn_close.PerformClick(), DialogResult.No)
+        Assert.Equal({"Are you sure you want to close Desktop Rose?"}, shown.ToArray)
+        Assert.True(side.Visible)
+        Assert.False(side.IsDisposed)
     End Sub
 End Class

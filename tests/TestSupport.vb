@@ -35,9 +35,9 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
-    ''' Runs an action while a timer closes each message box it opens; returns the texts shown, in order.
+    ''' Runs an action while a timer closes each message box it opens with the given answer; returns the texts shown, in order.
     ''' </summary>
-    Public Function Messages(ByVal action As Action) As List(Of String)
+    Public Function Messages(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.Yes) As List(Of String)
         Dim shown As New List(Of String)
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick, Sub()
@@ -45,7 +45,7 @@ Public Module TestSupport
                                         If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                                             Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                             shown.Add(CStr(text.GetValue(f)))
-                                            f.DialogResult = DialogResult.Yes
+                                            f.DialogResult = answer
                                             f.Close()
                                         End If
                                     Next

@@ -14,7 +14,7 @@ Public Class notefrm
     ''' </summary>
     Private Sub notefrm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
-        Dim cls1 As mainform = New mainform
+        Dim cls1 As mainform = main_form
        
         If Label1.Text = "" Then
             cmd = New OleDb.OleDbCommand("insert into notestable(notedat,notes,colr) values(?,?,?)", conn)

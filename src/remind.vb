@@ -67,7 +67,7 @@ Public Class remind
 
         Dim f As mainform
         Try
-            f = New mainform
+            f = main_form
 
             ' An empty labid means a new row is inserted. Otherwise labid holds the reno of the
             ' row to update.
@@ -164,6 +164,8 @@ Public Class remind
             flagvar2 = 1
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 End Class

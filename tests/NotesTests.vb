@@ -2,14 +2,15 @@ Imports System.Reflection
 
 Public Class NotesTests
 
-    ''' <summary>A sidebar on a fresh database, with the main window shown as after sign-in (notes and reminders open inside it).</summary>
+    ''' <summary>The program's sidebar, as at a start on a fresh database, with the main window shown as after sign-in (notes and reminders open inside it).</summary>
     Private Shared Function Sidebar() As mainform
         ResetDatabase()
         parent_form.Enabled = True
         parent_form.Show()
-        Dim side As New mainform
-        side.Show()
-        Return side
+        main_form.Hide()
+        main_form = New mainform
+        main_form.Show()
+        Return main_form
     End Function
 
     ''' <summary>Double-clicks a row of a grid as the user does.</summary>
@@ -32,7 +33,7 @@ Public Class NotesTests
             note.ComboBox1.SelectedItem = "Gold"
             note.CloseToolStripMenuItem.PerformClick()
         Next
-        side.getdata()
+        ' Closing a note refreshes the sidebar's list.
         Assert.Equal(2, side.DataGridView1.Rows.Count)
         DoubleClickRow(side.DataGridView1, 1)
         Dim edit As notefrm = Newest(Of notefrm)()
@@ -62,12 +63,12 @@ Public Class NotesTests
     <Fact>
     Public Sub RemindersAreMadeEditedListedAndDeletedAndAnEnabledOnePopsUp()
         Dim side As mainform = Sidebar()
+        Dim popups = Function() Application.OpenForms.Cast(Of Form).Count(Function(f) f.TopMost AndAlso f.Controls.OfType(Of Label).Any(Function(l) l.Text = side.PopupNotifier1.TitleText))
+        ' Saving a reminder refreshes the sidebar's list.
         NewReminder(side, "Stretch", True)
-        side.getreminderdata()
         Pump(1500)
-        Assert.Contains(Application.OpenForms.Cast(Of Form), Function(f) f.TopMost AndAlso f.Controls.OfType(Of Label).Any(Function(l) l.Text = side.PopupNotifier1.TitleText))
+        Assert.True(popups() > 0)
         NewReminder(side, "Water", False)
-        side.getreminderdata()
         Assert.Equal(2, side.DataGridView2.Rows.Count)
         DoubleClickRow(side.DataGridView2, 1)
         Dim edit As remind = Newest(Of remind)()
@@ -79,6 +80,15 @@ Public Class NotesTests
         Dim rows As DataTable = Query("select retitle, reinterval, reenabled, resound from remindertable order by reno")
         Assert.Equal({"Stretch", "5", "true", "false"}, rows.Rows(0).ItemArray.Select(Function(v) v.ToString).ToArray)
         Assert.Equal({"Drink water", "5", "false", "true"}, rows.Rows(1).ItemArray.Select(Function(v) v.ToString).ToArray)
+
+        ' Once the first reminder is disabled, its timer's next tick shows no popup.
+        DoubleClickRow(side.DataGridView2, 0)
+        Dim off As remind = Newest(Of remind)()
+        off.chkenable.Checked = False
+        Press(off.OK)
+        Dim shownBefore As Integer = popups()
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(side.Timer5, {EventArgs.Empty})
+        Assert.Equal(shownBefore, popups())
         side.DataGridView2.CurrentCell = side.DataGridView2.Rows(1).Cells(1)
         Press(side.Button4)
         Assert.Equal(1, Query("select * from remindertable").Rows.Count)
@@ -86,10 +96,19 @@ Public Class NotesTests
     End Sub
 
     <Fact>
-    Public Sub AReminderWithoutTitleIsNotSaved()
+    Public Sub AReminderWithoutTitleIsNotSavedAndAFailedSaveCanBeRetried()
         Dim side As mainform = Sidebar()
         Dim shown = Messages(Sub() NewReminder(side, "", True))
         Assert.Equal({"Enter the Title"}, shown.ToArray)
         Assert.Equal(0, Query("select * from remindertable").Rows.Count)
+
+        Dim r As remind = Newest(Of remind)()
+        r.txttitle.Text = "Stretch"
+        ' The first save fails in the database; the second one, after that is over, goes through.
+        Query("create trigger refuse before insert on remindertable begin select raise(abort, 'refused'); end")
+        Assert.Single(Messages(Sub() Press(r.OK)))
+        Query("drop trigger refuse")
+        Assert.Empty(Messages(Sub() Press(r.OK)))
+        Assert.Equal(1, Query("select * from remindertable").Rows.Count)
     End Sub
 End Class

@@ -157,14 +157,14 @@ Partial Public Class calender
     End Function
     ''' <summary>
     ''' Lists every note for the clicked day beyond the first three. The cell comes from the link's
-    ''' pixel position, and the date comes from today's month and year plus the day in Label8.
+    ''' pixel position, and the date comes from the shown month and year plus the day in Label8.
     ''' </summary>
     Private Sub lin_click(ByVal sender As Object, ByVal e As System.EventArgs)
         ListBox1.Items.Clear()
+        ListBox2.Items.Clear()
         link1 = DirectCast(sender, LinkLabel)
-        ' Month and year are reset to today here, so notes for a day in another displayed month
-        ' are looked up under the current month.
-        Dim da1 As Date = Today
+        ' Month and year are those of the shown month (Label10, Label1).
+        Dim da1 As Date = New Date(Label1.Text, Label10.Text, 1)
         Label10.Text = da1.Month
         Label11.Text = da1.Year
         Dim a1 As Integer
@@ -321,6 +321,9 @@ Partial Public Class calender
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            conn.Close()
         End Try
         ' Starts at 3 to skip the three highest-numbered notes. If there are three or fewer rows,
         ' nothing is added.

@@ -95,13 +95,13 @@ Partial Public Class calender
         ListBox1.Visible = False
         prevDate = d
         mon = prevDate.Month
-        d = prevDate.AddMonths(1)
+        d = MonthCalendar1.SelectionStart
         getdate(d)
         getday(prevDate.AddDays(1))
         Dim s2 As String = d.Month & "/" & "1" & "/" & d.Year
-        getday(DateTime.Parse(s2))
+        getday(DateTime.Parse(s2, Globalization.CultureInfo.InvariantCulture))
 
-        ai(getday(CDate(s2)))
+        ai(getday(DateTime.Parse(s2, Globalization.CultureInfo.InvariantCulture)))
         getdata()
         gettm()
     End Sub
@@ -184,7 +184,6 @@ Partial Public Class calender
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Dim cal As New calender
         If cal.Visible = True Then
             cal.BringToFront()
 

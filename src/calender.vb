@@ -41,7 +41,7 @@ Partial Public Class calender
 
         Ol.Height = 18
         ' The labels are compared as exact strings, so "01" or " 1" matches nothing. In rows 0 to
-        ' 2, x grows by 115 per column: column 3 gives 6 + 3 × 115 = 345.
+        ' 2 and in row 5, x grows by 115 per column: column 3 gives 6 + 3 × 115 = 345.
         If (Label15.Text = "0") And (Label4.Text = "0") Then
             f1 = 6
             f2 = 6
@@ -179,27 +179,27 @@ Partial Public Class calender
             f2 = 380
 
         ElseIf (Label15.Text = "5") And (Label4.Text = "1") Then
-            f1 = 15
+            f1 = 115
             f2 = 380
 
         ElseIf (Label15.Text = "5") And (Label4.Text = "2") Then
-            f1 = 30
+            f1 = 230
             f2 = 380
 
         ElseIf (Label15.Text = "5") And (Label4.Text = "3") Then
-            f1 = 45
+            f1 = 345
             f2 = 380
 
         ElseIf (Label15.Text = "5") And (Label4.Text = "4") Then
-            f1 = 60
+            f1 = 460
             f2 = 380
 
         ElseIf (Label15.Text = "5") And (Label4.Text = "5") Then
-            f1 = 75
+            f1 = 575
             f2 = 380
 
         ElseIf (Label15.Text = "5") And (Label4.Text = "6") Then
-            f1 = 90
+            f1 = 690
             f2 = 380
 
 

@@ -172,7 +172,6 @@ Public Class plnfrm
                     DataGridView1.Rows(i).DefaultCellStyle.BackColor = System.Drawing.Color.FromName(ds2.Tables(0).Rows(0)(1).ToString())
                 End If
 
-                DataGridView1.Rows(i).DefaultCellStyle.BackColor = System.Drawing.Color.FromName(ds2.Tables(0).Rows(0)(0).ToString())
             Next
         Catch
         End Try

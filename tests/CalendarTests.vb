@@ -105,14 +105,32 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
-    Public Sub ChoosingADateShowsTheNextMonthAndTheBarScrollsTheGrid()
+    Public Sub ChoosingADateShowsItsMonthWithItsMoreListAndTheBarScrollsTheGrid()
         Dim c = OpenCalender()
         AddNote(c, 1, "this month")
-        Raise(c.MonthCalendar1, "OnDateSelected", New DateRangeEventArgs(Today, Today))
-        Dim nextm As Date = New Date(Today.Year, Today.Month, 1).AddMonths(1)
-        Assert.Equal(MonthName(nextm.Month) & " " & nextm.Year, c.Label2.Text)
-        Assert.Equal("1", c.DataGridView2(nextm.DayOfWeek, 0).Value)
+        ' Chosen where dates are written day first; February 1st 2031 is a Saturday.
+        Dim chosen As Date = #2/10/2031#
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            c.MonthCalendar1.SetDate(chosen)
+            Raise(c.MonthCalendar1, "OnDateSelected", New DateRangeEventArgs(chosen, chosen))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal("February 2031", c.Label2.Text)
+        Assert.Equal("1", c.DataGridView2(6, 0).Value)
         Assert.Empty(c.DataGridView2.Controls.OfType(Of RichTextBox))
+
+        ' The "more" link of a day in the shown month lists that day's oldest note, once however often it is clicked.
+        For Each t In {"f1", "f2", "f3", "f4"}
+            AddNote(c, 1, t)
+        Next
+        Dim more As LinkLabel = c.DataGridView2.Controls.OfType(Of LinkLabel).Single()
+        Raise(more, "OnClick", EventArgs.Empty)
+        Raise(more, "OnClick", EventArgs.Empty)
+        Assert.Equal({"f1"}, c.ListBox1.Items.Cast(Of Object).Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal(1, c.ListBox2.Items.Count)
 
         c.VScrollBar2.Value = 40
         Raise(c.VScrollBar2, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbTrack, 40))

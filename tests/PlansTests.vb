@@ -79,13 +79,15 @@ Public Class PlansTests
     End Sub
 
     <Fact>
-    Public Sub DefaultColourIsStoredAndPaintsTheList()
+    Public Sub DefaultColourIsStoredAndDatesAlternateWithTheOtherColour()
         Dim list = OpenList()
         AddPlan(list, #5/10/2030 9:00:00 AM#, "a")
         AddPlan(list, #5/20/2030 10:00:00 AM#, "b")
+        AddPlan(list, #5/20/2030 11:00:00 AM#, "c")
         list.ComboBox1.Text = "Khaki"
         Assert.Equal("Khaki", Query("select decolor from plancolor").Rows(0)(0))
-        Assert.All(list.DataGridView1.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(Color.Khaki.ToArgb(), r.DefaultCellStyle.BackColor.ToArgb()))
+        Dim alternate As Color = Color.FromName(Query("select alcolor from plancolor").Rows(0)(0))
+        Assert.Equal({Color.Khaki.ToArgb(), alternate.ToArgb(), alternate.ToArgb()}, list.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DefaultCellStyle.BackColor.ToArgb()))
     End Sub
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>The main window (job 14): Help, Account, Logout and the share panel's email check.</summary>
+''' <summary>The main window: Help, Account, Logout and the share panel's email check.</summary>
 Public Class ParentTests
 
     Private Sub ShowParent()

@@ -1,4 +1,4 @@
-''' <summary>The Time tab (job 13): clock at start, stopwatch and countdown, opened from Time as the program does.</summary>
+''' <summary>The Time tab: clock at start, stopwatch and countdown, opened from Time as the program does.</summary>
 Public Class TimeTests
 
     Private Sub OpenTimeTab()

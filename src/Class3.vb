@@ -130,7 +130,7 @@ Partial Public Class Class3
     End Function
 
 
-    Public Function insertdata(ByVal user_name As String) As Boolean
+    Public Function insertdata(ByVal sql As String) As Boolean
 
         Dim com As OleDbCommand
         Dim db As OleDbConnection = New OleDbConnection(Connection.ASConnection)
@@ -140,7 +140,7 @@ Partial Public Class Class3
             End If
             com = New OleDbCommand
             com.Connection = db
-            com.CommandText = user_name
+            com.CommandText = sql
             com.CommandType = CommandType.Text
             no = com.ExecuteNonQuery()
             If no = 1 Then
@@ -156,10 +156,10 @@ Partial Public Class Class3
         End Try
     End Function
 
-    Public Function returndataset(ByVal user_name As String) As DataSet
+    Public Function returndataset(ByVal sql As String) As DataSet
 
         Dim db2 As OleDbConnection = New OleDbConnection(Connection.ASConnection)
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(user_name, db2)
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter(sql, db2)
         Dim bld As OleDbCommandBuilder = New OleDbCommandBuilder(da)
         Dim com As OleDbCommand = New OleDbCommand
         If db2.State = ConnectionState.Closed Then
@@ -168,7 +168,7 @@ Partial Public Class Class3
         bld.QuotePrefix = "["
         bld.QuoteSuffix = "]"
         com.Connection = db2
-        com.CommandText = user_name
+        com.CommandText = sql
         da.SelectCommand = com
         ds1.Clear()
         da.Fill(ds1, "data")
@@ -177,10 +177,10 @@ Partial Public Class Class3
     End Function
 
 
-    Public Function load1(ByVal user_name As String) As OleDbDataAdapter
+    Public Function load1(ByVal sql As String) As OleDbDataAdapter
 
         Dim db As OleDbConnection = New OleDbConnection(Connection.ASConnection)
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(user_name, db)
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter(sql, db)
         bld = New OleDbCommandBuilder(da)
         Dim com As OleDbCommand = New OleDbCommand
         Try
@@ -190,7 +190,7 @@ Partial Public Class Class3
             bld.QuotePrefix = "["
             bld.QuoteSuffix = "]"
             com.Connection = db
-            com.CommandText = user_name
+            com.CommandText = sql
             da.SelectCommand = com
             ds1.Clear()
             da.Fill(ds1, "data")
@@ -241,10 +241,10 @@ Partial Public Class Class3
         End Try
     End Function
 
-    Public Function returngrid(ByVal user_name As String) As DataTable
+    Public Function returngrid(ByVal sql As String) As DataTable
 
         Dim db2 As OleDbConnection = New OleDbConnection(Connection.ASConnection)
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(user_name, db2)
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter(sql, db2)
         Dim bld As OleDbCommandBuilder = New OleDbCommandBuilder(da)
         Dim com As OleDbCommand = New OleDbCommand
         Try
@@ -254,7 +254,7 @@ Partial Public Class Class3
             bld.QuotePrefix = "["
             bld.QuoteSuffix = "]"
             com.Connection = db2
-            com.CommandText = user_name
+            com.CommandText = sql
             da.SelectCommand = com
             ds1.Clear()
             da.Fill(ds1, "data")

@@ -20,7 +20,7 @@ Public Class remind
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowse.Click
+    Private Sub cmdbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowse.Click
         ' FileName is cleared first so that a cancelled dialog leaves it empty, which also clears
         ' txtfile.
         OpenFileDialog1.FileName = ""

@@ -7,19 +7,19 @@ Partial Public Class calender
     ''' Label4, both as text "0" to "5" and "0" to "6". The result is always 0.
     ''' </summary>
     Function create_link(ByVal i1 As Integer)
-        Dim lin As LinkLabel
-        lin = New LinkLabel
+        Dim link As LinkLabel
+        link = New LinkLabel
         ' Static, so if neither label matches any branch, the link reuses the previous link's
         ' position.
         Static x As Integer
         Static y As Integer
-        lin.Name = "loanno2" + i1.ToString
-        lin.Text = "more"
-        lin.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        lin.Width = 50
-        lin.LinkBehavior = LinkBehavior.AlwaysUnderline
-        lin.Height = 15
-        AddHandler lin.Click, AddressOf lin_click
+        link.Name = "loanno2" + i1.ToString
+        link.Text = "more"
+        link.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        link.Width = 50
+        link.LinkBehavior = LinkBehavior.AlwaysUnderline
+        link.Height = 15
+        AddHandler link.Click, AddressOf lin_click
         ' Positions follow x = 5 + 94 * column and y = 80 + 80 * row. For example, row 2, column 3
         ' gives (287, 240).
         If Label15.Text = "0" And Label4.Text = "0" Then
@@ -151,8 +151,8 @@ Partial Public Class calender
         End If
         ' The table's x steps 94 apart; the link is moved onto the grid's 115-pixel columns, and
         ' lin_click maps it back before reading the table, so both tables must change together.
-        lin.Location = New Point(5 + ((x - 5) \ 94) * 115, y)
-        DataGridView2.Controls.Add(lin)
+        link.Location = New Point(5 + ((x - 5) \ 94) * 115, y)
+        DataGridView2.Controls.Add(link)
         Return 0
     End Function
     ''' <summary>
@@ -164,10 +164,10 @@ Partial Public Class calender
         ListBox2.Items.Clear()
         link1 = DirectCast(sender, LinkLabel)
         ' Month and year are those of the shown month (Label10, Label1).
-        Dim da1 As Date = New Date(Label1.Text, Label10.Text, 1)
-        Label10.Text = da1.Month
-        Label11.Text = da1.Year
-        Dim a1 As Integer
+        Dim shown As Date = New Date(Label1.Text, Label10.Text, 1)
+        Label10.Text = shown.Month
+        Label11.Text = shown.Year
+        Dim column As Integer
         Dim rowIndex As Integer
         Dim x As Integer
         Dim y As Integer
@@ -175,136 +175,136 @@ Partial Public Class calender
         x = 5 + ((x - 5) \ 115) * 94
         y = link1.Location.Y
         ' This reverses the table in create_link. A location that matches no entry leaves rowIndex
-        ' and a1 at 0.
+        ' and column at 0.
         If x = 5 And y = 80 Then
             rowIndex = 0
-            a1 = 0
+            column = 0
         ElseIf x = 99 And y = 80 Then
             rowIndex = 0
-            a1 = 1
+            column = 1
         ElseIf x = 193 And y = 80 Then
             rowIndex = 0
-            a1 = 2
+            column = 2
         ElseIf x = 287 And y = 80 Then
             rowIndex = 0
-            a1 = 3
+            column = 3
         ElseIf x = 381 And y = 80 Then
             rowIndex = 0
-            a1 = 4
+            column = 4
         ElseIf x = 475 And y = 80 Then
             rowIndex = 0
-            a1 = 5
+            column = 5
         ElseIf x = 569 And y = 80 Then
             rowIndex = 0
-            a1 = 6
+            column = 6
         ElseIf x = 5 And y = 160 Then
             rowIndex = 1
-            a1 = 0
+            column = 0
         ElseIf x = 99 And y = 160 Then
             rowIndex = 1
-            a1 = 1
+            column = 1
         ElseIf x = 193 And y = 160 Then
             rowIndex = 1
-            a1 = 2
+            column = 2
         ElseIf x = 287 And y = 160 Then
             rowIndex = 1
-            a1 = 3
+            column = 3
         ElseIf x = 381 And y = 160 Then
             rowIndex = 1
-            a1 = 4
+            column = 4
         ElseIf x = 475 And y = 160 Then
             rowIndex = 1
-            a1 = 5
+            column = 5
         ElseIf x = 569 And y = 160 Then
             rowIndex = 1
-            a1 = 6
+            column = 6
         ElseIf x = 5 And y = 240 Then
             rowIndex = 2
-            a1 = 0
+            column = 0
         ElseIf x = 99 And y = 240 Then
             rowIndex = 2
-            a1 = 1
+            column = 1
         ElseIf x = 193 And y = 240 Then
             rowIndex = 2
-            a1 = 2
+            column = 2
         ElseIf x = 287 And y = 240 Then
             rowIndex = 2
-            a1 = 3
+            column = 3
         ElseIf x = 381 And y = 240 Then
             rowIndex = 2
-            a1 = 4
+            column = 4
         ElseIf x = 475 And y = 240 Then
             rowIndex = 2
-            a1 = 5
+            column = 5
         ElseIf x = 569 And y = 240 Then
             rowIndex = 2
-            a1 = 6
+            column = 6
         ElseIf x = 5 And y = 320 Then
             rowIndex = 3
-            a1 = 0
+            column = 0
         ElseIf x = 99 And y = 320 Then
             rowIndex = 3
-            a1 = 1
+            column = 1
         ElseIf x = 193 And y = 320 Then
             rowIndex = 3
-            a1 = 2
+            column = 2
         ElseIf x = 287 And y = 320 Then
             rowIndex = 3
-            a1 = 3
+            column = 3
         ElseIf x = 381 And y = 320 Then
             rowIndex = 3
-            a1 = 4
+            column = 4
         ElseIf x = 475 And y = 320 Then
             rowIndex = 3
-            a1 = 5
+            column = 5
         ElseIf x = 569 And y = 320 Then
             rowIndex = 3
-            a1 = 6
+            column = 6
         ElseIf x = 5 And y = 400 Then
             rowIndex = 4
-            a1 = 0
+            column = 0
         ElseIf x = 99 And y = 400 Then
             rowIndex = 4
-            a1 = 1
+            column = 1
         ElseIf x = 193 And y = 400 Then
             rowIndex = 4
-            a1 = 2
+            column = 2
         ElseIf x = 287 And y = 400 Then
             rowIndex = 4
-            a1 = 3
+            column = 3
         ElseIf x = 381 And y = 400 Then
             rowIndex = 4
-            a1 = 4
+            column = 4
         ElseIf x = 475 And y = 400 Then
             rowIndex = 4
-            a1 = 5
+            column = 5
         ElseIf x = 569 And y = 400 Then
             rowIndex = 4
-            a1 = 6
+            column = 6
         ElseIf x = 5 And y = 480 Then
             rowIndex = 5
-            a1 = 0
+            column = 0
         ElseIf x = 99 And y = 480 Then
             rowIndex = 5
-            a1 = 1
+            column = 1
         ElseIf x = 193 And y = 480 Then
             rowIndex = 5
-            a1 = 2
+            column = 2
         ElseIf x = 287 And y = 480 Then
             rowIndex = 5
-            a1 = 3
+            column = 3
         ElseIf x = 381 And y = 480 Then
             rowIndex = 5
-            a1 = 4
+            column = 4
         ElseIf x = 475 And y = 480 Then
             rowIndex = 5
-            a1 = 5
+            column = 5
         ElseIf x = 569 And y = 480 Then
             rowIndex = 5
-            a1 = 6
+            column = 6
         End If
         ListBox1.Visible = True
-        Label8.Text = DataGridView2.Rows(rowIndex).Cells(a1).Value
+        Label8.Text = DataGridView2.Rows(rowIndex).Cells(column).Value
         ' Dates are stored as month/day/year text, so this string must match the form written by
         ' the insert in Button6_Click.
         Label12.Text = Label10.Text & "/" & Label8.Text & "/" & Label11.Text
@@ -421,11 +421,11 @@ Partial Public Class calender
                 conn.Close()
                 ' Space for the day's extra notes is 20 per note after the first. For example, 4
                 ' notes gives 60, and 1 note gives 0.
-                hieght = 0
+                noteoffset = 0
                 If ds.Tables(0).Rows.Count - 1 = 0 Then
-                    hieght = 0
+                    noteoffset = 0
                 Else
-                    hieght = (ds.Tables(0).Rows.Count - 1) * 20
+                    noteoffset = (ds.Tables(0).Rows.Count - 1) * 20
                 End If
             Else
                 MessageBox.Show("Enter the notes")

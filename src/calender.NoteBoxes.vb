@@ -2,9 +2,9 @@ Imports System.Data.SqlClient
 Partial Public Class calender
     Inherits System.Windows.Forms.Form
 
-    Private hieght As Integer
-    Private j As Integer
-    Private v As Integer
+    Private noteoffset As Integer
+    Private boxleft As Integer
+    Private boxtop As Integer
 
     Friend WithEvents Label29 As System.Windows.Forms.Label
     Friend WithEvents Label31 As System.Windows.Forms.Label
@@ -41,189 +41,189 @@ Partial Public Class calender
             rtx.BorderStyle = BorderStyle.Fixed3D
             rtx.Height = 18
             ' Label15 selects the week row (0 to 5) and Label4 the weekday column (0 to 6). Rows
-            ' are 80 pixels apart from a base of 20, shifted by hieght. For example, row 2 with
-            ' hieght 10 gives v = 180 + 10 = 190. Column offsets are uneven (5, 120, 238, 360,
+            ' are 80 pixels apart from a base of 20, shifted by noteoffset. For example, row 2 with
+            ' noteoffset 10 gives boxtop = 180 + 10 = 190. Column offsets are uneven (5, 120, 238, 360,
             ' 469, 580, 695), so they are listed per case rather than computed.
             If Label15.Text = "0" And Label4.Text = "0" Then
-                j = 5
-                v = 20
-                v = v + Me.hieght
+                boxleft = 5
+                boxtop = 20
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "0" And Label4.Text = "1" Then
-                j = 120
-                v = 20
-                v = v + Me.hieght
+                boxleft = 120
+                boxtop = 20
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "0" And Label4.Text = "2" Then
-                j = 238
-                v = 20
-                v = v + Me.hieght
+                boxleft = 238
+                boxtop = 20
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "0" And Label4.Text = "3" Then
-                j = 360
-                v = 20
-                v = v + Me.hieght
+                boxleft = 360
+                boxtop = 20
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "0" And Label4.Text = "4" Then
-                j = 469
-                v = 20
-                v = v + Me.hieght
+                boxleft = 469
+                boxtop = 20
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "0" And Label4.Text = "5" Then
-                j = 580
-                v = 20
-                v = v + Me.hieght
+                boxleft = 580
+                boxtop = 20
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "0" And Label4.Text = "6" Then
-                j = 695
-                v = 20
-                v = v + Me.hieght
+                boxleft = 695
+                boxtop = 20
+                boxtop = boxtop + Me.noteoffset
 
             ElseIf Label15.Text = "1" And Label4.Text = "0" Then
-                j = 5
-                v = 100
-                v = v + Me.hieght
+                boxleft = 5
+                boxtop = 100
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "1" And Label4.Text = "1" Then
-                j = 120
-                v = 100
-                v = v + Me.hieght
+                boxleft = 120
+                boxtop = 100
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "1" And Label4.Text = "2" Then
-                j = 238
-                v = 100
-                v = v + Me.hieght
+                boxleft = 238
+                boxtop = 100
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "1" And Label4.Text = "3" Then
-                j = 360
-                v = 100
-                v = v + Me.hieght
+                boxleft = 360
+                boxtop = 100
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "1" And Label4.Text = "4" Then
-                j = 469
-                v = 100
-                v = v + Me.hieght
+                boxleft = 469
+                boxtop = 100
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "1" And Label4.Text = "5" Then
-                j = 580
-                v = 100
-                v = v + Me.hieght
+                boxleft = 580
+                boxtop = 100
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "1" And Label4.Text = "6" Then
-                j = 695
-                v = 100
-                v = v + Me.hieght
+                boxleft = 695
+                boxtop = 100
+                boxtop = boxtop + Me.noteoffset
 
             ElseIf Label15.Text = "2" And Label4.Text = "0" Then
-                j = 5
-                v = 180
-                v = v + Me.hieght
+                boxleft = 5
+                boxtop = 180
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "2" And Label4.Text = "1" Then
-                j = 120
-                v = 180
-                v = v + Me.hieght
+                boxleft = 120
+                boxtop = 180
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "2" And Label4.Text = "2" Then
-                j = 238
-                v = 180
-                v = v + Me.hieght
+                boxleft = 238
+                boxtop = 180
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "2" And Label4.Text = "3" Then
-                j = 360
-                v = 180
-                v = v + Me.hieght
+                boxleft = 360
+                boxtop = 180
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "2" And Label4.Text = "4" Then
-                j = 469
-                v = 180
-                v = v + Me.hieght
+                boxleft = 469
+                boxtop = 180
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "2" And Label4.Text = "5" Then
-                j = 580
-                v = 180
-                v = v + Me.hieght
+                boxleft = 580
+                boxtop = 180
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "2" And Label4.Text = "6" Then
-                j = 695
-                v = 180
-                v = v + Me.hieght
+                boxleft = 695
+                boxtop = 180
+                boxtop = boxtop + Me.noteoffset
 
             ElseIf Label15.Text = "3" And Label4.Text = "0" Then
-                j = 5
-                v = 260
-                v = v + Me.hieght
+                boxleft = 5
+                boxtop = 260
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "3" And Label4.Text = "1" Then
-                j = 120
-                v = 260
-                v = v + Me.hieght
+                boxleft = 120
+                boxtop = 260
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "3" And Label4.Text = "2" Then
-                j = 238
-                v = 260
-                v = v + Me.hieght
+                boxleft = 238
+                boxtop = 260
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "3" And Label4.Text = "3" Then
-                j = 360
-                v = 260
-                v = v + Me.hieght
+                boxleft = 360
+                boxtop = 260
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "3" And Label4.Text = "4" Then
-                j = 469
-                v = 260
-                v = v + Me.hieght
+                boxleft = 469
+                boxtop = 260
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "3" And Label4.Text = "5" Then
-                j = 580
-                v = 260
-                v = v + Me.hieght
+                boxleft = 580
+                boxtop = 260
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "3" And Label4.Text = "6" Then
-                j = 695
-                v = 260
-                v = v + Me.hieght
+                boxleft = 695
+                boxtop = 260
+                boxtop = boxtop + Me.noteoffset
 
             ElseIf Label15.Text = "4" And Label4.Text = "0" Then
-                j = 5
-                v = 340
-                v = v + Me.hieght
+                boxleft = 5
+                boxtop = 340
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "4" And Label4.Text = "1" Then
-                j = 120
-                v = 340
-                v = v + Me.hieght
+                boxleft = 120
+                boxtop = 340
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "4" And Label4.Text = "2" Then
-                j = 238
-                v = 340
-                v = v + Me.hieght
+                boxleft = 238
+                boxtop = 340
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "4" And Label4.Text = "3" Then
-                j = 360
-                v = 340
-                v = v + Me.hieght
+                boxleft = 360
+                boxtop = 340
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "4" And Label4.Text = "4" Then
-                j = 469
-                v = 340
-                v = v + Me.hieght
+                boxleft = 469
+                boxtop = 340
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "4" And Label4.Text = "5" Then
-                j = 580
-                v = 340
-                v = v + Me.hieght
+                boxleft = 580
+                boxtop = 340
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "4" And Label4.Text = "6" Then
-                j = 695
-                v = 340
-                v = v + Me.hieght
+                boxleft = 695
+                boxtop = 340
+                boxtop = boxtop + Me.noteoffset
 
 
             ElseIf Label15.Text = "5" And Label4.Text = "0" Then
-                j = 5
-                v = 420
-                v = v + Me.hieght
+                boxleft = 5
+                boxtop = 420
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "5" And Label4.Text = "1" Then
-                j = 120
-                v = 420
-                v = v + Me.hieght
+                boxleft = 120
+                boxtop = 420
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "5" And Label4.Text = "2" Then
-                j = 238
-                v = 420
-                v = v + Me.hieght
+                boxleft = 238
+                boxtop = 420
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "5" And Label4.Text = "3" Then
-                j = 360
-                v = 420
-                v = v + Me.hieght
+                boxleft = 360
+                boxtop = 420
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "5" And Label4.Text = "4" Then
-                j = 469
-                v = 420
-                v = v + Me.hieght
+                boxleft = 469
+                boxtop = 420
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "5" And Label4.Text = "5" Then
-                j = 580
-                v = 420
-                v = v + Me.hieght
+                boxleft = 580
+                boxtop = 420
+                boxtop = boxtop + Me.noteoffset
             ElseIf Label15.Text = "5" And Label4.Text = "6" Then
-                j = 695
-                v = 420
-                v = v + Me.hieght
+                boxleft = 695
+                boxtop = 420
+                boxtop = boxtop + Me.noteoffset
             End If
 
             ' If either label holds a value outside those ranges, no branch runs. The box then
-            ' reuses j and v from the previous call, because they are form fields, or (0, 0) if
+            ' reuses boxleft and boxtop from the previous call, because they are form fields, or (0, 0) if
             ' nothing has set them yet. It lands on top of an earlier box instead of failing.
-            rtx.Location = New System.Drawing.Point(j, v)
+            rtx.Location = New System.Drawing.Point(boxleft, boxtop)
 
             ' The location is relative to the grid's client area, since the box becomes a child of
             ' the grid and not of the form.

@@ -321,7 +321,7 @@ Partial Public Class calender
             Label15.Text = (first + day - 1) \ 7
             Label4.Text = (first + day - 1) Mod 7
             If count(day) < 3 Then
-                hieght = count(day) * 20
+                noteoffset = count(day) * 20
                 Label16.Text = row("notetext")
                 Label29.Text = row("noteno")
                 create_controlss(row("noteno"))
@@ -357,14 +357,14 @@ Partial Public Class calender
 
     ''' <summary>
     ''' Puts the note just saved into its cell (Label17 row, Label18 column) below the day's earlier
-    ''' notes, hieght apart; the fourth becomes the "more" link. getdata then redraws the month.
+    ''' notes, noteoffset apart; the fourth becomes the "more" link. getdata then redraws the month.
     ''' </summary>
     Sub create_controlok(ByVal i As Integer)
         If RichTextBox1.Text = "" Then Exit Sub
         Label15.Text = Label17.Text
         Label4.Text = Label18.Text
         Label16.Text = RichTextBox1.Text
-        If hieght >= 60 Then Label31.Text = "k"
+        If noteoffset >= 60 Then Label31.Text = "k"
         create_controlss(i)
     End Sub
 

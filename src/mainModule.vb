@@ -72,7 +72,7 @@ Module mainModule
         main_form.GroupPanel1.Visible = False
         main_form.ShowInTaskbar = False
         main_form.BringToFront()
-        main_form.c.Hide()
+        main_form.tabs.Hide()
     End Sub
 
 End Module

@@ -20,7 +20,7 @@ Partial Public Class mainform
     Dim sr As StreamReader
     Dim wr As StreamWriter
     Private com As New OleDbCommand
-    Dim bul As Boolean
+    Dim flipped As Boolean
     Private conn As New OleDbConnection
     Private cmd As New OleDbCommand
     Private da As New OleDbDataAdapter
@@ -29,19 +29,19 @@ Partial Public Class mainform
     Private Dss1 As New DataSet
     Dim min As Boolean
     Dim logincheck As Integer
-    Public c As New Morell.GroupPanel.GroupPanel
+    Public tabs As New Morell.GroupPanel.GroupPanel
     Dim flag As Integer = 1
-    Dim obj As New Class3
+    Dim checks As New Class3
     Dim sql As String
-    Dim inde As Integer = 0
+    Dim lastindex As Integer = 0
     Dim revar As Integer = 1
-    Dim t4 As New Morell.GroupPanel.TabPage("Home")
-    Dim t5 As New Morell.GroupPanel.TabPage("Calender")
-    Dim t7 As New Morell.GroupPanel.TabPage("Time")
+    Dim hometab As New Morell.GroupPanel.TabPage("Home")
+    Dim calendertab As New Morell.GroupPanel.TabPage("Calender")
+    Dim timetab As New Morell.GroupPanel.TabPage("Time")
     Dim flg As Integer = 0
     '------------------------------------------------------------------------------------------------------------
-    Private Sub c_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.BackColorChanged
-        c.BackColor = Color.WhiteSmoke
+    Private Sub mainform_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.BackColorChanged
+        tabs.BackColor = Color.WhiteSmoke
     End Sub
     '------------------------------------------------------------------------------------------------------------
     Private Sub mainform_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -61,7 +61,7 @@ Partial Public Class mainform
     End Sub
 
     '------------------------------------------------------------------------------------------------------------
-    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub mainform_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         uidtxt.Text = Me.Tag
         imagepath = Directory.GetCurrentDirectory.ToString
         clockobj.Show()
@@ -112,27 +112,27 @@ Partial Public Class mainform
         forpnl.Size = loginpnl.Size
         reg.Size = loginpnl.Size
 
-        t4.AddControl(notespnl)
-        t5.AddControl(homepnl)
-        t7.AddControl(planpnl)
-        c.Controls.Clear()
-        c.TabPages.Add(t4)
-        c.TabPages.Add(t5)
-        c.TabPages.Add(t7)
-        c.Font = New Font("Verdana", 9, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        c.TabHeight = 22
-        c.BorderStyle = BorderStyle.FixedSingle
-        c.BackColor = Color.WhiteSmoke
-        c.ColorLeft = Color.WhiteSmoke
-        c.ColorRight = Color.WhiteSmoke
-        c.Width = 195
-        c.UpImage = ImageList1.Images(0)
-        c.DownImage = ImageList1.Images(1)
+        hometab.AddControl(notespnl)
+        calendertab.AddControl(homepnl)
+        timetab.AddControl(planpnl)
+        tabs.Controls.Clear()
+        tabs.TabPages.Add(hometab)
+        tabs.TabPages.Add(calendertab)
+        tabs.TabPages.Add(timetab)
+        tabs.Font = New Font("Verdana", 9, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        tabs.TabHeight = 22
+        tabs.BorderStyle = BorderStyle.FixedSingle
+        tabs.BackColor = Color.WhiteSmoke
+        tabs.ColorLeft = Color.WhiteSmoke
+        tabs.ColorRight = Color.WhiteSmoke
+        tabs.Width = 195
+        tabs.UpImage = ImageList1.Images(0)
+        tabs.DownImage = ImageList1.Images(1)
         loginpnl.BringToFront()
-        c.Visible = False
-        Me.Size = New Size(c.Width + 1, 740)
+        tabs.Visible = False
+        Me.Size = New Size(tabs.Width + 1, 740)
         Me.Location = New Point(830, 4)
-        Me.Controls.Add(c)
+        Me.Controls.Add(tabs)
 
         Dim da As New OleDbDataAdapter
         Dim ds As New DataSet
@@ -187,7 +187,7 @@ Partial Public Class mainform
         End
     End Sub
     '------------------------------------------------------------------------------------------------------------
-    Private Sub Button1_Click_2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         lbl.Text = ""
         Dim sConnection As New SqlConnection
         Dim c1 As New OleDbConnection
@@ -317,7 +317,7 @@ Partial Public Class mainform
         pnlflower.Visible = False
         TextBox1.Visible = True
         arrow1.Visible = False
-        If obj.checkuser(uidtxt.Text) = True Then
+        If checks.checkuser(uidtxt.Text) = True Then
 
             lbl.Visible = True
             lbl.Text = "User ID incorrect"
@@ -327,7 +327,7 @@ Partial Public Class mainform
             pnlflower.Visible = True
             Exit Sub
         Else
-            If obj.checkpwd(uidtxt.Text, pwdtxt.Text) = True Then
+            If checks.checkpwd(uidtxt.Text, pwdtxt.Text) = True Then
                 Button5.Visible = False
                 flip.Visible = False
                 Panel2.Visible = False
@@ -347,13 +347,13 @@ Partial Public Class mainform
                 End If
 
                 pnlflower.Visible = False
-                c.SelectedIndex = 0
-                Me.Size = New Size(c.Width + 1, 740)
+                tabs.SelectedIndex = 0
+                Me.Size = New Size(tabs.Width + 1, 740)
                 Me.Location = New Point(830, 2)
                 Me.Height = 740
                 Me.Width = 200
-                c.Width = 821
-                c.Height = 547
+                tabs.Width = 821
+                tabs.Height = 547
                 arrow1.Visible = False
                 Button5.Visible = True
                 flip.Visible = True
@@ -369,20 +369,20 @@ Partial Public Class mainform
                 login_name = uidtxt.Text
                 loginpnl.Visible = False
                 GroupPanel1.Visible = True
-                c.Location = New Point(13, MenuStrip1.Height + Panel_image.Height + 105)
+                tabs.Location = New Point(13, MenuStrip1.Height + Panel_image.Height + 105)
                 Panel_home.Location = New Point(2, 191)
-                c.Width = 175
-                c.Height = 500
-                c.Visible = True
-                c.BringToFront()
+                tabs.Width = 175
+                tabs.Height = 500
+                tabs.Visible = True
+                tabs.BringToFront()
                 Button5.Visible = True
                 Panel2.Visible = True
 
                 If main_form.WindowState = FormWindowState.Minimized Then
                     parent_form.WindowState = FormWindowState.Minimized
                 End If
-                c.BorderStyle = BorderStyle.None
-                Me.Controls.Add(c)
+                tabs.BorderStyle = BorderStyle.None
+                Me.Controls.Add(tabs)
                 lbl.Text = ""
                 lbl.Visible = False
                 login_flag = True
@@ -520,7 +520,7 @@ Partial Public Class mainform
                 month1.DataGridView1.Location = New Point(4, 30)
                 parent_form.Button3.Enabled = True
                 If parent_form.Visible = False Then
-                    Button5_Click_1(Nothing, Nothing)
+                    Button5_Click(Nothing, Nothing)
                     month1.Height = 500
                     month1.Width = 826
                 End If
@@ -552,7 +552,7 @@ Partial Public Class mainform
                 parent_form.LinkLabel1.Location = New Point(2, 690)
                 parent_form.Button3.Enabled = True
                 If parent_form.Visible = False Then
-                    Button5_Click_1(Nothing, Nothing)
+                    Button5_Click(Nothing, Nothing)
                     timeobj.Height = 500
                     timeobj.Width = 824
 
@@ -587,23 +587,23 @@ Partial Public Class mainform
     End Function
     '-------------------------------------------------------------------------
     Private Sub Timer_btn_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles Timer_btn.Elapsed
-        If Not inde = c.SelectedIndex Then
+        If Not lastindex = tabs.SelectedIndex Then
 
-            If c.SelectedIndex = 0 Then
+            If tabs.SelectedIndex = 0 Then
 
                 select_form("HM")
 
-            ElseIf c.SelectedIndex = 1 Then
+            ElseIf tabs.SelectedIndex = 1 Then
 
                 select_form("NT")
 
-            ElseIf c.SelectedIndex = 2 Then
+            ElseIf tabs.SelectedIndex = 2 Then
 
                 select_form("TMR")
 
             End If
         End If
-        inde = c.SelectedIndex
+        lastindex = tabs.SelectedIndex
         If logincheck = 1 Then
             logincheck = 0
             MsgBox("Checking your registration details. Internet connection neccessary for this. Kindly Press OK to go ahead", , "Desktop Rose")
@@ -615,7 +615,7 @@ Partial Public Class mainform
 
     End Sub
     '-----------------------------------------------------------------------------------
-    Public Function hideall11() As Integer
+    Public Function hideall() As Integer
 
         remindobj.Hide()
         notefrmobj.Hide()
@@ -650,23 +650,23 @@ Partial Public Class mainform
 
     End Sub
     '------------------------------------------------------------------------------------
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flip.Click
-        If bul = False Then
+    Private Sub flip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flip.Click
+        If flipped = False Then
             Me.Location = New Point(2, 2)
             Button5.Visible = False
             arrow1.Visible = True
             parent_form.Location = New Point(Me.Width, 1)
-        ElseIf bul = True Then
+        ElseIf flipped = True Then
             Me.Location = New Point(830, 2)
             arrow1.Visible = False
             Button5.Visible = True
             parent_form.Location = New Point(2, 2)
         End If
 
-        If bul = True Then
-            bul = False
-        ElseIf bul = False Then
-            bul = True
+        If flipped = True Then
+            flipped = False
+        ElseIf flipped = False Then
+            flipped = True
         End If
     End Sub
     '----------------------------------------------------------------------
@@ -700,9 +700,9 @@ Partial Public Class mainform
         Button1.BackgroundImage = ImageList2.Images(0)
     End Sub
     '----------------------------------------------------------------------
-    Dim f As Integer
+    Dim parenthidden As Integer
     Private Sub arrow1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles arrow1.Click
-        If f = 0 Then
+        If parenthidden = 0 Then
             parent_form.Visible = False
             arrow1.BackgroundImage = ImageList3.Images(0)
             Timer1.Enabled = False
@@ -711,8 +711,8 @@ Partial Public Class mainform
             ElseIf Me.Location.X = 0 Then
                 parent_form.Location = New Point(Me.Width, 2)
             End If
-            f = 1
-        ElseIf f = 1 Then
+            parenthidden = 1
+        ElseIf parenthidden = 1 Then
             If Me.Location.X = 830 Then
                 parent_form.Location = New Point(2, 2)
                 arrow1.BackgroundImage = ImageList3.Images(1)
@@ -723,12 +723,12 @@ Partial Public Class mainform
             parent_form.Visible = True
             arrow1.BackgroundImage = ImageList3.Images(1)
             Timer1.Enabled = True
-            f = 0
+            parenthidden = 0
         End If
     End Sub
     '----------------------------------------------------------------------
-    Private Sub Button5_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
-        If f = 0 Then
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If parenthidden = 0 Then
             parent_form.Visible = False
             Button5.BackgroundImage = ImageList3.Images(1)
             Timer1.Enabled = False
@@ -737,8 +737,8 @@ Partial Public Class mainform
             ElseIf Me.Location.X = 0 Then
                 parent_form.Location = New Point(Me.Width, 2)
             End If
-            f = 1
-        ElseIf f = 1 Then
+            parenthidden = 1
+        ElseIf parenthidden = 1 Then
             If Me.Location.X = 830 Then
                 parent_form.Location = New Point(2, 2)
                 Button5.BackgroundImage = ImageList3.Images(0)
@@ -749,7 +749,7 @@ Partial Public Class mainform
             parent_form.Visible = True
             Button5.BackgroundImage = ImageList3.Images(0)
             Timer1.Enabled = True
-            f = 0
+            parenthidden = 0
         End If
     End Sub
     '--------------------------------------------------------------------------------
@@ -1193,7 +1193,7 @@ Partial Public Class mainform
     End Sub
 
 
-    Private Sub LinkLabel1_LinkClicked_1(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles NewuserLinkLabel1.LinkClicked
+    Private Sub NewuserLinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles NewuserLinkLabel1.LinkClicked
 
     End Sub
 

@@ -86,13 +86,13 @@ Public Class plnfrm
 
         If (flagvar1 = 1) Then
             main_form.hideforplans()
-            Dim n1 As New plans
-            n1.labid.Text = ""
-            n1.MdiParent = parent_form
-            n1.BringToFront()
-            n1.ShowInTaskbar = False
-            n1.TopMost = True
-            n1.Show()
+            Dim editor As New plans
+            editor.labid.Text = ""
+            editor.MdiParent = parent_form
+            editor.BringToFront()
+            editor.ShowInTaskbar = False
+            editor.TopMost = True
+            editor.Show()
             flagvar1 = 1
         End If
 
@@ -125,17 +125,17 @@ Public Class plnfrm
         If DataGridView1.CurrentCell.ColumnIndex = 0 Then
 
             main_form.hideforplans()
-            Dim n1 As New plans
-            n1.labid.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString()
-            n1.TextBox1.Text = DataGridView1.CurrentRow.Cells(4).Value.ToString()
-            n1.DateTimePicker3.Text = DataGridView1.CurrentRow.Cells(2).Value.ToString()
-            n1.DateTimePicker1.Text = DataGridView1.CurrentRow.Cells(3).Value.ToString()
-            n1.TextBox2.Text = DataGridView1.CurrentRow.Cells(5).Value.ToString()
-            n1.MdiParent = parent_form
-            n1.BringToFront()
-            n1.Show()
-            n1.ShowInTaskbar = False
-            n1.TopMost = True
+            Dim editor As New plans
+            editor.labid.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString()
+            editor.TextBox1.Text = DataGridView1.CurrentRow.Cells(4).Value.ToString()
+            editor.DateTimePicker3.Text = DataGridView1.CurrentRow.Cells(2).Value.ToString()
+            editor.DateTimePicker1.Text = DataGridView1.CurrentRow.Cells(3).Value.ToString()
+            editor.TextBox2.Text = DataGridView1.CurrentRow.Cells(5).Value.ToString()
+            editor.MdiParent = parent_form
+            editor.BringToFront()
+            editor.Show()
+            editor.ShowInTaskbar = False
+            editor.TopMost = True
 
         End If
     End Sub

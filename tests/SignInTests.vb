@@ -40,7 +40,7 @@ Public Class SignInTests
         side.pwdtxt.Text = "nope"
         side.Button1.PerformClick()
         Assert.Equal("Password incorrect", side.lbl.Text)
-        Assert.False(side.c.Visible)
+        Assert.False(side.tabs.Visible)
     End Sub
 
     <Fact>
@@ -50,7 +50,7 @@ Public Class SignInTests
         Dim side As mainform = Sidebar("ann", "pw")
         Dim shown = Messages(Sub() side.Button1.PerformClick())
         Assert.Equal({"Please Enter valid email address (example : me@domain.com)"}, shown.ToArray)
-        Assert.False(side.c.Visible)
+        Assert.False(side.tabs.Visible)
     End Sub
 
     <Fact>
@@ -62,8 +62,8 @@ Public Class SignInTests
                                  side.Button1.PerformClick()
                                  Pump(2500)
                              End Sub)
-        Assert.True(side.c.Visible)
-        Assert.Equal(3, side.c.TabPages.Count)
+        Assert.True(side.tabs.Visible)
+        Assert.Equal(3, side.tabs.TabPages.Count)
         Assert.Equal(True, Query("select loginstatus from login2").Rows(0)(0))
         Assert.Contains(shown, Function(m) m.StartsWith("Checking your registration details"))
         Assert.Contains("Internet  connection fail!!  Try after  sometimes", shown)

@@ -37,7 +37,7 @@ Partial Public Class Class3
 
     Public Function checkuser(ByVal user_name As String) As Boolean
         Try
-            Dim user_com As OleDbCommand = New OleDbCommand
+            Dim user_com As OleDbCommand
             Dim str_username As String
             If db.State = ConnectionState.Closed Then
                 db.Open()
@@ -70,7 +70,6 @@ Partial Public Class Class3
         Try
             Dim user_com As OleDbCommand
             Dim str_pass As String
-            user_com = New OleDbCommand()
             If db.State = ConnectionState.Closed Then
                 db.Open()
             End If
@@ -104,7 +103,6 @@ Partial Public Class Class3
             If db.State = ConnectionState.Closed Then
                 db.Open()
             End If
-            eid_com = New OleDbCommand()
             eid_com = New OleDbCommand("Select emailid from login2 where UserName = ?", db)
             eid_com.Parameters.AddWithValue("@UserName", If(user_name, ""))
 

@@ -11,11 +11,10 @@ Public Class Form1
         str2 = ""
         str3 = ""
         Try
-            Dim cmd As New SqlCommand
             Dim sdr As SqlDataReader
             conn = New SqlConnection("Data Source=203.0.113.10;Initial Catalog=zoomsale;User Id=<db-user>;pwd=<db-password>;Network Library=DBMSSOCN")
             conn.Open()
-            cmd = New SqlCommand("select * from register where email=@email", conn)
+            Dim cmd As New SqlCommand("select * from register where email=@email", conn)
             cmd.Parameters.AddWithValue("@email", TextBox1.Text)
             sdr = cmd.ExecuteReader
             While (sdr.Read = True)
@@ -49,9 +48,7 @@ Public Class Form1
         phoneText = "Ph(-00 - 00 - 00000000)"
         Dim mail As String
         mail = headerText + vbCrLf + greetingText + vbCrLf + thanksText + vbCrLf + instructionsText + vbCrLf + userNameText + vbCrLf + passwordText + vbCrLf + helpText + vbCrLf + closingText + vbCrLf + supportText + vbCrLf + websiteText + vbCrLf + addressLine1 + vbCrLf + addressLine2 + vbCrLf + phoneText + vbCrLf
-        Dim email As String
-        email = TextBox1.Text
-        SmtpMail.Send("support@vendor.example", email, "thanks", mail)
+        SmtpMail.Send("support@vendor.example", TextBox1.Text, "thanks", mail)
         MsgBox("see your password in your mail account")
 
     End Sub

@@ -8,7 +8,6 @@ Public Class Logout
     Private Sub Logout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If MsgBox("Are you sure you want to log out?", MsgBoxStyle.YesNo, "Logout") = MsgBoxResult.Yes Then
             Dim db As New OleDbConnection(ASConnection)
-            Dim com As New OleDbCommand
             Try
                 timer_en = False
                 parent_form.Timer1.Enabled = False
@@ -17,7 +16,7 @@ Public Class Logout
                     db.Open()
                 End If
 
-                com = New OleDbCommand("update login2 set loginstatus = false", db)
+                Dim com As New OleDbCommand("update login2 set loginstatus = false", db)
                 com.ExecuteNonQuery()
 
                 showsignin()

@@ -7,15 +7,14 @@ Partial Public Class calender
     ''' Label4, both as text "0" to "5" and "0" to "6". The result is always 0.
     ''' </summary>
     Function create_link(ByVal i1 As Integer)
-        Dim link As LinkLabel
-        link = New LinkLabel
+        Dim link As New LinkLabel
         ' Static, so if neither label matches any branch, the link reuses the previous link's
         ' position.
         Static x As Integer
         Static y As Integer
         link.Name = "loanno2" + i1.ToString
         link.Text = "more"
-        link.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        link.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, 0)
         link.Width = 50
         link.LinkBehavior = LinkBehavior.AlwaysUnderline
         link.Height = 15

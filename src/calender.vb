@@ -29,7 +29,7 @@ Partial Public Class calender
         ' This copies the label's text at this moment. Later changes to Label16 do not update the
         ' box.
         Ol.Text = Label16.Text
-        Ol.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Ol.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, 0)
         Ol.Width = 70
         Ol.ReadOnly = True
         ' A single-line TextBox takes its height from the font. With Multiline on, the Height of

@@ -70,8 +70,7 @@ Partial Public Class mainform
         clockobj.Visible = False
 
 
-        Dim t As String = timeobj.gettime
-        If t = "y" Then
+        If timeobj.gettime = "y" Then
             clockobj.Visible = True
         End If
         getdata()
@@ -119,7 +118,7 @@ Partial Public Class mainform
         tabs.TabPages.Add(hometab)
         tabs.TabPages.Add(calendertab)
         tabs.TabPages.Add(timetab)
-        tabs.Font = New Font("Verdana", 9, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        tabs.Font = New Font("Verdana", 9, FontStyle.Bold, GraphicsUnit.Point, 0)
         tabs.TabHeight = 22
         tabs.BorderStyle = BorderStyle.FixedSingle
         tabs.BackColor = Color.WhiteSmoke
@@ -134,11 +133,7 @@ Partial Public Class mainform
         Me.Location = New Point(830, 4)
         Me.Controls.Add(tabs)
 
-        Dim da As New OleDbDataAdapter
         Dim ds As New DataSet
-        Dim da1 As New SqlDataAdapter
-        Dim cmd As New SqlCommand
-        Dim ds1 As New DataSet
         Try
 
             If db.State = ConnectionState.Closed Then db.Open()
@@ -164,7 +159,7 @@ Partial Public Class mainform
         End Try
         Try
 
-            da = New OleDbDataAdapter("select * from login2", db)
+            Dim da As New OleDbDataAdapter("select * from login2", db)
             da.Fill(ds)
             If ds.Tables(0).Rows.Count > 0 Then
                 If ds.Tables(0).Rows(0).Item(12) = True Then
@@ -300,8 +295,7 @@ Partial Public Class mainform
         Catch ex As Exception
             MsgBox("Reg Table not found.", , "Desktop Rose")
         End Try
-        Dim sqlco As New OleDbCommand
-        sqlco = New OleDbCommand("select loginstatus from login2 where username = ?", c1)
+        Dim sqlco As New OleDbCommand("select loginstatus from login2 where username = ?", c1)
         sqlco.Parameters.AddWithValue("?", uidtxt.Text)
         If IsDBNull(sqlco.ExecuteScalar) Then
             loginstatus = False
@@ -403,8 +397,7 @@ Partial Public Class mainform
                 If c1.State = ConnectionState.Closed Then
                     c1.Open()
                 End If
-                Dim com As New OleDbCommand
-                com = New OleDbCommand("update login2 set loginstatus = true", c1)
+                Dim com As New OleDbCommand("update login2 set loginstatus = true", c1)
                 com.ExecuteNonQuery()
                 c1.Close()
                 Timer_btn.Enabled = False
@@ -607,10 +600,8 @@ Partial Public Class mainform
         If logincheck = 1 Then
             logincheck = 0
             MsgBox("Checking your registration details. Internet connection neccessary for this. Kindly Press OK to go ahead", , "Desktop Rose")
-            If 1 = 1 Then
-                frmlogin.Show()
-                frmlogin.BringToFront()
-            End If
+            frmlogin.Show()
+            frmlogin.BringToFront()
         End If
 
     End Sub
@@ -635,7 +626,6 @@ Partial Public Class mainform
             db.Open()
         End If
         Dim pv As OleDbCommand
-        pv = New OleDbCommand
         If CheckBox1.Checked = True Then
             pv = New OleDbCommand("update login2 set remember = true where username = ?", db)
         ElseIf CheckBox1.Checked = False Then
@@ -754,9 +744,7 @@ Partial Public Class mainform
     End Sub
     '--------------------------------------------------------------------------------
     Private Sub Button2_Click_2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim nf As Integer
         Dim shownote As New notefrm
-        nf = DataGridView1.Rows.Count
         shownote.Label2.Text = ""
         shownote.BringToFront()
         shownote.Show()
@@ -870,7 +858,6 @@ Partial Public Class mainform
     '------------------------------------------------------------------------------------------------------------------
 
     Private Sub DataGridView2_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
-        Dim re As String
         Dim inx As Integer
         Dim ind As Integer
 
@@ -885,19 +872,16 @@ Partial Public Class mainform
         End If
 
         txtdr.txtfile.Text = DataGridView2.CurrentRow.Cells(4).Value.ToString
-        re = DataGridView2.CurrentRow.Cells(5).Value.ToString
-        If re = "true" Then
+        If DataGridView2.CurrentRow.Cells(5).Value.ToString = "true" Then
             txtdr.chkenable.Checked = True
         End If
-        Dim st As String
-        st = DataGridView2.CurrentRow.Cells(6).Value.ToString
-        If st = "true" Then
+        If DataGridView2.CurrentRow.Cells(6).Value.ToString = "true" Then
             txtdr.chksound.Checked = True
         End If
         inx = DataGridView2.Rows.Count
         If Not inx = 1 Then
             ind = DataGridView2.Rows.IndexOf(DataGridView2.Rows(inx - 1))
-            inx = Integer.Parse(ind.ToString)
+            inx = ind
             txtdr.labcount.Text = DataGridView2.Rows(inx - 1).Cells(0).Value.ToString
         Else
             txtdr.labcount.Text = 0
@@ -946,7 +930,7 @@ Partial Public Class mainform
                     txtdr.Show()
                     If Not row_cnt = 1 Then
                         ind = DataGridView2.Rows.IndexOf(DataGridView2.Rows(row_cnt - 1))
-                        i = Integer.Parse(ind.ToString)
+                        i = ind
                         txtdr.labcount.Text = DataGridView2.Rows(i - 1).Cells(0).Value.ToString
                     Else
                         txtdr.labcount.Text = 0

@@ -14,7 +14,6 @@ Public Class notefrm
     ''' </summary>
     Private Sub notefrm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
-        Dim cls1 As mainform = main_form
        
         If Label1.Text = "" Then
             cmd = New OleDb.OleDbCommand("insert into notestable(notedat,notes,colr) values(?,?,?)", conn)
@@ -26,7 +25,7 @@ Public Class notefrm
             conn.Open()
             cmd.ExecuteNonQuery()
             conn.Close()
-            cls1.getdata()
+            main_form.getdata()
         Else
             cmd = New OleDb.OleDbCommand("update notestable set notedat= ?, notes= ?, colr= ? where noteno= ?", conn)
             cmd.Parameters.AddWithValue("@notedat", Today.Date.ToShortDateString)
@@ -37,7 +36,7 @@ Public Class notefrm
             conn.Open()
             cmd.ExecuteNonQuery()
             conn.Close()
-            cls1.getdata()
+            main_form.getdata()
         End If
         mainModule.flagvar = 0
 

@@ -80,9 +80,8 @@ Public Class parent
         xlBook.Windows.Item(1).WindowState = Excel.XlWindowState.xlMaximized
         xlBook.Worksheets("Sheet1").Cells(2, 2).Value = ".....PLAN LIST...."
         Dim ds As New DataSet()
-        Dim da As New OleDbDataAdapter
         db = New OleDbConnection(ASConnection)
-        da = New OleDbDataAdapter("select * from plantable  ", db)
+        Dim da As New OleDbDataAdapter("select * from plantable  ", db)
         ' The adapter opens and closes db itself because db is still closed here.
         da.Fill(ds, "plantable")
         Dim r, c, f As Integer
@@ -304,20 +303,17 @@ Public Class parent
             info.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         End If
 
-        Dim accda As New OleDbDataAdapter()
 
 
         Dim accds As New DataSet()
-        Dim accdb As New OleDbConnection()
-
-        accdb = New OleDbConnection(ASConnection)
+        Dim accdb As New OleDbConnection(ASConnection)
         If (accdb.State = ConnectionState.Closed) Then
             ' Because the connection is opened here, Fill leaves it open afterwards.
             accdb.Open()
         End If
 
 
-        accda = New OleDbDataAdapter("Select * from login2", accdb)
+        Dim accda As New OleDbDataAdapter("Select * from login2", accdb)
         accda.Fill(accds)
         accdb.Close()
         Try

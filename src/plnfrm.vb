@@ -77,9 +77,7 @@ Public Class plnfrm
         conn.Close()
         da = New OleDbDataAdapter(cmd)
         da.Fill(ds)
-        Dim cnt As Integer
-        cnt = ds.Tables(0).Rows.Count()
-        Return cnt
+        Return ds.Tables(0).Rows.Count()
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -296,12 +294,9 @@ Public Class plnfrm
         xlBook.Windows(1).WindowState = Excel.XlWindowState.xlMaximized
         xlBook.Worksheets("Sheet1").Cells(2, 2).Value = ".....PLAN LIST...."
         Dim ds As DataSet = New DataSet
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter
-        Dim conn As OleDbConnection = New OleDbConnection
-
-        conn = New OleDbConnection(Connection.ASConnection)
+        Dim conn As New OleDbConnection(Connection.ASConnection)
         ' Fill opens and closes the connection itself.
-        da = New OleDbDataAdapter("select * from plantable  ", conn)
+        Dim da As New OleDbDataAdapter("select * from plantable  ", conn)
 
         da.Fill(ds, "plantable")
 

@@ -65,10 +65,7 @@ Public Class remind
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
 
-        Dim f As mainform
         Try
-            f = main_form
-
             ' An empty labid means a new row is inserted. Otherwise labid holds the reno of the
             ' row to update.
             If labid.Text = "" Then
@@ -112,7 +109,7 @@ Public Class remind
                         cmd.ExecuteNonQuery()
                         conn.Close()
                     End If
-                    f.remindset()
+                    main_form.remindset()
                     Me.Hide()
                 End If
             Else
@@ -156,11 +153,11 @@ Public Class remind
                     conn.Close()
                 End If
                 Me.Hide()
-                f.remindset()
+                main_form.remindset()
             End If
             ' This reload and the flag below also run when the empty-title warning is shown,
             ' because only the insert is skipped.
-            f.getreminderdata()
+            main_form.getreminderdata()
             flagvar2 = 1
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -51,17 +51,17 @@ Partial Public Class calender
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If strOp = "editlist" Then
-            Dim int1, int3 As Integer
-            int1 = ListBox1.SelectedIndex
-            int3 = ListBox2.Items.Item(int1)
+            Dim selected, noteno As Integer
+            selected = ListBox1.SelectedIndex
+            noteno = ListBox2.Items.Item(selected)
             conn.ConnectionString = Connection.ASConnection
             conn.Open()
-            cmd = New OleDbCommand("delete * from daytab where noteno=" & int3, conn)
+            cmd = New OleDbCommand("delete * from daytab where noteno=" & noteno, conn)
             cmd.ExecuteNonQuery()
             conn.Close()
 
-            ListBox1.Items.RemoveAt(int1)
-            ListBox2.Items.RemoveAt(int1)
+            ListBox1.Items.RemoveAt(selected)
+            ListBox2.Items.RemoveAt(selected)
             Panel1.SendToBack()
         Else
             conn.ConnectionString = Connection.ASConnection
@@ -87,20 +87,11 @@ Partial Public Class calender
 
     Private Sub MonthCalendar1_DateSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateSelected
 
-        Dim prevDate As DateTime
-        Dim mon As Integer
-
-        Dim selMonth As Integer = MonthCalendar1.SelectionStart.Month
         DataGridView2.Controls.Clear()
         ListBox1.Visible = False
-        prevDate = d
-        mon = prevDate.Month
         d = MonthCalendar1.SelectionStart
         getdate(d)
-        getday(prevDate.AddDays(1))
         Dim s2 As String = d.Month & "/" & "1" & "/" & d.Year
-        getday(DateTime.Parse(s2, Globalization.CultureInfo.InvariantCulture))
-
         ai(getday(DateTime.Parse(s2, Globalization.CultureInfo.InvariantCulture)))
         getdata()
         gettm()

@@ -362,28 +362,28 @@ Partial Public Class calender
             ' An empty text adds nothing, but the grid is still rebuilt below.
             If RichTextBox1.Text <> "" Then
                 Me.Panel1.SendToBack()
-                Dim dayuno1 As Integer
-                dayuno1 = Me.DataGridView2.CurrentCell.ColumnIndex
+                Dim daynumber As Integer
+                daynumber = Me.DataGridView2.CurrentCell.ColumnIndex
                 Dim dayname As String
                 dayname = ""
                 ' Column 0 is Sunday, so the grid's columns must run Sunday to Saturday. Any other
                 ' index leaves dayname empty.
-                If dayuno1 = 0 Then
+                If daynumber = 0 Then
                     dayname = "Sunday"
-                ElseIf dayuno1 = 1 Then
+                ElseIf daynumber = 1 Then
                     dayname = "Monday"
-                ElseIf dayuno1 = 2 Then
+                ElseIf daynumber = 2 Then
                     dayname = "Tuesday"
-                ElseIf dayuno1 = 3 Then
+                ElseIf daynumber = 3 Then
                     dayname = "Wednesday"
-                ElseIf dayuno1 = 4 Then
+                ElseIf daynumber = 4 Then
                     dayname = "Thursday"
-                ElseIf dayuno1 = 5 Then
+                ElseIf daynumber = 5 Then
                     dayname = "Friday"
-                ElseIf dayuno1 = 6 Then
+                ElseIf daynumber = 6 Then
                     dayname = "Saturday"
                 End If
-                Me.TextBox4.Text = dayname.ToString
+                Me.TextBox4.Text = dayname
                 ' Keeps the row and column of the cell being saved.
                 Label17.Text = Label15.Text
                 Label18.Text = Label4.Text

@@ -791,14 +791,14 @@ Partial Public Class mainform
     End Sub
     '---------------------------------------------------------------
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
-        Dim txtd As New notefrm
-        txtd.TextBox1.Text = DataGridView1.CurrentRow.Cells(2).Value.ToString
-        txtd.Label1.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString
-        txtd.Label2.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString
-        txtd.Show()
-        txtd.TopMost = True
-        txtd.ShowInTaskbar = False
-        txtd.Location = New Point(599, 250)
+        Dim note As New notefrm
+        note.TextBox1.Text = DataGridView1.CurrentRow.Cells(2).Value.ToString
+        note.Label1.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString
+        note.Label2.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString
+        note.Show()
+        note.TopMost = True
+        note.ShowInTaskbar = False
+        note.Location = New Point(599, 250)
     End Sub
 
     Private Sub DataGridView1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.MouseEnter
@@ -861,35 +861,35 @@ Partial Public Class mainform
         Dim inx As Integer
         Dim ind As Integer
 
-        Dim txtdr As New remind
-        txtdr.labid.Text = DataGridView2.CurrentRow.Cells(0).Value.ToString
-        txtdr.txttitle.Text = DataGridView2.CurrentRow.Cells(1).Value.ToString
-        txtdr.txtcontent.Text = DataGridView2.CurrentRow.Cells(2).Value.ToString
+        Dim reminder As New remind
+        reminder.labid.Text = DataGridView2.CurrentRow.Cells(0).Value.ToString
+        reminder.txttitle.Text = DataGridView2.CurrentRow.Cells(1).Value.ToString
+        reminder.txtcontent.Text = DataGridView2.CurrentRow.Cells(2).Value.ToString
         If DataGridView2.CurrentRow.Cells(3).Value.ToString = "" Then
-            txtdr.intervalbox.Value = 30
+            reminder.intervalbox.Value = 30
         Else
-            txtdr.intervalbox.Value = DataGridView2.CurrentRow.Cells(3).Value.ToString
+            reminder.intervalbox.Value = DataGridView2.CurrentRow.Cells(3).Value.ToString
         End If
 
-        txtdr.txtfile.Text = DataGridView2.CurrentRow.Cells(4).Value.ToString
+        reminder.txtfile.Text = DataGridView2.CurrentRow.Cells(4).Value.ToString
         If DataGridView2.CurrentRow.Cells(5).Value.ToString = "true" Then
-            txtdr.chkenable.Checked = True
+            reminder.chkenable.Checked = True
         End If
         If DataGridView2.CurrentRow.Cells(6).Value.ToString = "true" Then
-            txtdr.chksound.Checked = True
+            reminder.chksound.Checked = True
         End If
         inx = DataGridView2.Rows.Count
         If Not inx = 1 Then
             ind = DataGridView2.Rows.IndexOf(DataGridView2.Rows(inx - 1))
             inx = ind
-            txtdr.labcount.Text = DataGridView2.Rows(inx - 1).Cells(0).Value.ToString
+            reminder.labcount.Text = DataGridView2.Rows(inx - 1).Cells(0).Value.ToString
         Else
-            txtdr.labcount.Text = 0
+            reminder.labcount.Text = 0
         End If
 
-        txtdr.MdiParent = parent_form
-        txtdr.Show()
-        txtdr.BringToFront()
+        reminder.MdiParent = parent_form
+        reminder.Show()
+        reminder.BringToFront()
     End Sub
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
@@ -915,27 +915,27 @@ Partial Public Class mainform
     End Sub
     '--------------------------------------------------------------- 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim txtdr As remind
+        Dim reminder As remind
         Dim row_cnt, ind, i As Integer
         Try
             If DataGridView2.RowCount < 16 Then
                 If flagvar2 = 1 Then
                     flagvar2 = 0
-                    txtdr = New remind
+                    reminder = New remind
                     row_cnt = DataGridView2.Rows.Count
-                    txtdr.labid.Text = ""
+                    reminder.labid.Text = ""
 
-                    txtdr.MdiParent = parent_form
-                    txtdr.BringToFront()
-                    txtdr.Show()
+                    reminder.MdiParent = parent_form
+                    reminder.BringToFront()
+                    reminder.Show()
                     If Not row_cnt = 1 Then
                         ind = DataGridView2.Rows.IndexOf(DataGridView2.Rows(row_cnt - 1))
                         i = ind
-                        txtdr.labcount.Text = DataGridView2.Rows(i - 1).Cells(0).Value.ToString
+                        reminder.labcount.Text = DataGridView2.Rows(i - 1).Cells(0).Value.ToString
                     Else
-                        txtdr.labcount.Text = 0
+                        reminder.labcount.Text = 0
                     End If
-                    txtdr.intervalbox.Value = 30
+                    reminder.intervalbox.Value = 30
 
                 End If
             Else

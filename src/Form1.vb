@@ -1,15 +1,15 @@
 Imports System.Web.Mail
 Imports System.Data.SqlClient
 Public Class Form1
-    Dim str1, str2, str3 As String
+    Dim password, fullname, emailid As String
     Dim com As New SqlCommand
     Dim conn As New SqlConnection
     Dim da As New SqlDataAdapter
     Dim ds As New DataSet
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        str1 = ""
-        str2 = ""
-        str3 = ""
+        password = ""
+        fullname = ""
+        emailid = ""
         Try
             Dim sdr As SqlDataReader
             conn = New SqlConnection("Data Source=203.0.113.10;Initial Catalog=zoomsale;User Id=<db-user>;pwd=<db-password>;Network Library=DBMSSOCN")
@@ -19,9 +19,9 @@ Public Class Form1
             sdr = cmd.ExecuteReader
             While (sdr.Read = True)
 
-                str1 = sdr(8).ToString
-                str2 = sdr(0).ToString
-                str3 = sdr(2).ToString
+                password = sdr(8).ToString
+                fullname = sdr(0).ToString
+                emailid = sdr(2).ToString
 
             End While
             conn.Close()
@@ -32,13 +32,13 @@ Public Class Form1
         Dim headerText, greetingText, thanksText, instructionsText, userNameText, passwordText, helpText As String
         Dim closingText, supportText, websiteText, addressLine1, addressLine2, phoneText As String
         headerText = "Your Password is Enclosed."
-        greetingText = "Dear" & " " & str2 + ","
+        greetingText = "Dear" & " " & fullname + ","
 
         thanksText = "Thanks for signing up for Welvibex Desktop Rose 20 day trial demo ! Getting more ORGANISED and SMART just got a whole lot easier."
         instructionsText = "Your user name and temporary password are below.  Note that passwords are case sensitive, and your user name is in the form of your email address. You can change your password from the account button."
         userNameText = "User Name:" & " " & TextBox1.Text
 
-        passwordText = "Temporary Password:" & " " & str1
+        passwordText = "Temporary Password:" & " " & password
         helpText = "For help and more information on the product. Use the FORUMS at www.vendor.example/forum"
         closingText = "Thank you,"
         supportText = "Welvibex(Support)"

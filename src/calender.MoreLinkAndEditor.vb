@@ -12,7 +12,7 @@ Partial Public Class calender
         ' position.
         Static x As Integer
         Static y As Integer
-        link.Name = "loanno2" + i1.ToString
+        link.Name = "noteno2" + i1.ToString
         link.Text = "more"
         link.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, 0)
         link.Width = 50

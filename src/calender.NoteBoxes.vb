@@ -29,7 +29,7 @@ Partial Public Class calender
             AddHandler rtx.Click, AddressOf textboxmonth_click
 
             ' Calling twice with the same i1 yields two controls with the same name.
-            rtx.Name = "loanno2" & i1.ToString
+            rtx.Name = "noteno2" & i1.ToString
             rtx.Text = Label16.Text
             rtx.Font = New System.Drawing.Font("Verdana", 7.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, 0)
             ' Label29 text travels with the box in Tag, separate from the Label16 text it shows.

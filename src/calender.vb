@@ -10,36 +10,36 @@ Partial Public Class calender
     Friend WithEvents Label4 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' Puts one read-only box showing the selected loan number into the grid cell picked by Label15
+    ''' Puts one read-only box showing Label16's text into the grid cell picked by Label15
     ''' (week row, "0" to "5") and Label4 (weekday column, "0" to "6"). It always returns 0.
     ''' </summary>
     Public Function create_controls2(ByVal i1 As Integer) As Object
 
-        Dim Ol As New System.Windows.Forms.TextBox
+        Dim box As New System.Windows.Forms.TextBox
         Static first As Integer = 1
         ' f1 and f2 are Static, so they keep the last position between calls. If the labels match
         ' no branch, the box lands where the previous one did, or at 0,0 on the first call.
         Static f1 As Integer
         Static f2 As Integer
 
-        ' The index is added after the "1", so i1 = 3 gives "loanno13".
-        Ol.Name = "loanno1" + (i1).ToString()
+        ' The index is added after the "1", so i1 = 3 gives "noteno13".
+        box.Name = "noteno1" + (i1).ToString()
 
-        Ol.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        box.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         ' This copies the label's text at this moment. Later changes to Label16 do not update the
         ' box.
-        Ol.Text = Label16.Text
-        Ol.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, 0)
-        Ol.Width = 70
-        Ol.ReadOnly = True
+        box.Text = Label16.Text
+        box.Font = New Font("Verdana", 8.25, FontStyle.Bold, GraphicsUnit.Point, 0)
+        box.Width = 70
+        box.ReadOnly = True
         ' A single-line TextBox takes its height from the font. With Multiline on, the Height of
         ' 18 set below is used.
-        Ol.Multiline = True
-        Ol.BackColor = Color.Violet
-        Ol.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        box.Multiline = True
+        box.BackColor = Color.Violet
+        box.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 
 
-        Ol.Height = 18
+        box.Height = 18
         ' The labels are compared as exact strings, so "01" or " 1" matches nothing. In rows 0 to
         ' 2 and in row 5, x grows by 115 per column: column 3 gives 6 + 3 × 115 = 345.
         If (Label15.Text = "0") And (Label4.Text = "0") Then
@@ -208,10 +208,10 @@ Partial Public Class calender
         End If
 
         ' The point is relative to DataGridView2, because the box is added to its Controls.
-        Ol.Location = New System.Drawing.Point(f1, f2)
+        box.Location = New System.Drawing.Point(f1, f2)
 
 
-        DataGridView2.Controls.Add(Ol)
+        DataGridView2.Controls.Add(box)
 
         Return 0
 

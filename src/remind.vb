@@ -5,7 +5,7 @@ Public Class remind
     Dim cmd As New OleDbCommand
     Dim da As New OleDbDataAdapter
     Dim ds As New DataSet
-    Dim enstr, sostr As String
+    Dim enabledflag, soundflag As String
     Private Sub remind_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         conn.ConnectionString = ASConnection
 
@@ -50,7 +50,7 @@ Public Class remind
     ''' <summary>
     ''' Parameters are bound by position, not by name. Each "?" takes the next added value, so this
     ''' order must match the column list: retitle, recontent, reinterval, soundfiles, reenabled,
-    ''' resound. enstr and sostr are read here, so they must be set before this call.
+    ''' resound. enabledflag and soundflag are read here, so they must be set before this call.
     ''' </summary>
     Private Sub AddReminderParameters()
         cmd.Parameters.AddWithValue("?", txttitle.Text)
@@ -59,8 +59,8 @@ Public Class remind
         ' example, 30 minutes is sent as "30".
         cmd.Parameters.AddWithValue("?", intervalbox.Value.ToString)
         cmd.Parameters.AddWithValue("?", txtfile.Text)
-        cmd.Parameters.AddWithValue("?", enstr)
-        cmd.Parameters.AddWithValue("?", sostr)
+        cmd.Parameters.AddWithValue("?", enabledflag)
+        cmd.Parameters.AddWithValue("?", soundflag)
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
@@ -77,32 +77,32 @@ Public Class remind
                     If chksound.Checked = True And chkenable.Checked = True Then
                         ' Both flags are stored as the strings "true" and "false", not as
                         ' booleans.
-                        sostr = "true"
-                        enstr = "true"
+                        soundflag = "true"
+                        enabledflag = "true"
                         cmd = New OleDbCommand("insert into remindertable(retitle,recontent,reinterval,soundfiles,reenabled,resound) Values(?,?,?,?,?,?)", conn)
                         AddReminderParameters()
                         conn.Open()
                         cmd.ExecuteNonQuery()
                         conn.Close()
                     ElseIf chksound.Checked = True And chkenable.Checked = False Then
-                        sostr = "true"
-                        enstr = "false"
+                        soundflag = "true"
+                        enabledflag = "false"
                         cmd = New OleDbCommand("insert into remindertable(retitle,recontent,reinterval,soundfiles,reenabled,resound) Values(?,?,?,?,?,?)", conn)
                         AddReminderParameters()
                         conn.Open()
                         cmd.ExecuteNonQuery()
                         conn.Close()
                     ElseIf chksound.Checked = False And chkenable.Checked = True Then
-                        sostr = "false"
-                        enstr = "true"
+                        soundflag = "false"
+                        enabledflag = "true"
                         cmd = New OleDbCommand("insert into remindertable(retitle,recontent,reinterval,soundfiles,reenabled,resound) Values(?,?,?,?,?,?)", conn)
                         AddReminderParameters()
                         conn.Open()
                         cmd.ExecuteNonQuery()
                         conn.Close()
                     Else
-                        sostr = "false"
-                        enstr = "false"
+                        soundflag = "false"
+                        enabledflag = "false"
                         cmd = New OleDbCommand("insert into remindertable(retitle,recontent,reinterval,soundfiles,reenabled,resound) Values(?,?,?,?,?,?)", conn)
                         AddReminderParameters()
                         conn.Open()
@@ -114,8 +114,8 @@ Public Class remind
                 End If
             Else
                 If chksound.Checked = True And chkenable.Checked = True Then
-                    sostr = "true"
-                    enstr = "true"
+                    soundflag = "true"
+                    enabledflag = "true"
                     cmd = New OleDbCommand("update remindertable set retitle = ?, recontent=?,reinterval=?, soundfiles=?,reenabled=?,resound=?  where reno=?", conn)
                     AddReminderParameters()
                     ' The reno value is added last because its "?" sits in the where clause, after
@@ -125,8 +125,8 @@ Public Class remind
                     cmd.ExecuteNonQuery()
                     conn.Close()
                 ElseIf chksound.Checked = True And chkenable.Checked = False Then
-                    sostr = "true"
-                    enstr = "false"
+                    soundflag = "true"
+                    enabledflag = "false"
                     cmd = New OleDbCommand("update remindertable set retitle = ?, recontent=?,reinterval=?, soundfiles=?,reenabled=?,resound=? where reno=? ", conn)
                     AddReminderParameters()
                     cmd.Parameters.AddWithValue("?", labid.Text)
@@ -134,8 +134,8 @@ Public Class remind
                     cmd.ExecuteNonQuery()
                     conn.Close()
                 ElseIf chksound.Checked = False And chkenable.Checked = True Then
-                    sostr = "false"
-                    enstr = "true"
+                    soundflag = "false"
+                    enabledflag = "true"
                     cmd = New OleDbCommand("update remindertable set retitle = ?, recontent=?,reinterval=?, soundfiles=?,reenabled=?,resound=? where reno=? ", conn)
                     AddReminderParameters()
                     cmd.Parameters.AddWithValue("?", labid.Text)
@@ -143,8 +143,8 @@ Public Class remind
                     cmd.ExecuteNonQuery()
                     conn.Close()
                 Else
-                    sostr = "false"
-                    enstr = "false"
+                    soundflag = "false"
+                    enabledflag = "false"
                     cmd = New OleDbCommand("update remindertable set retitle = ?, recontent=?,reinterval=?, soundfiles=?,reenabled=?,resound=? where reno=? ", conn)
                     AddReminderParameters()
                     cmd.Parameters.AddWithValue("?", labid.Text)

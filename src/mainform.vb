@@ -24,9 +24,9 @@ Partial Public Class mainform
     Private conn As New OleDbConnection
     Private cmd As New OleDbCommand
     Private da As New OleDbDataAdapter
-    Private dss As New DataSet
+    Private notesdata As New DataSet
     Private ds As New DataSet
-    Private Dss1 As New DataSet
+    Private remindersdata As New DataSet
     Dim min As Boolean
     Dim logincheck As Integer
     Public tabs As New Morell.GroupPanel.GroupPanel
@@ -34,7 +34,7 @@ Partial Public Class mainform
     Dim checks As New Class3
     Dim sql As String
     Dim lastindex As Integer = 0
-    Dim revar As Integer = 1
+    Dim reminderoff As Integer = 1
     Dim hometab As New Morell.GroupPanel.TabPage("Home")
     Dim calendertab As New Morell.GroupPanel.TabPage("Calender")
     Dim timetab As New Morell.GroupPanel.TabPage("Time")
@@ -754,15 +754,15 @@ Partial Public Class mainform
     End Sub
     '----------------------------------------------------------------
     Public Function getdata()
-        dss.Clear()
+        notesdata.Clear()
         conn.ConnectionString = ASConnection
         cmd = New OleDbCommand("select * from notestable", conn)
         conn.Open()
         cmd.ExecuteNonQuery()
         conn.Close()
         da = New OleDbDataAdapter(cmd)
-        da.Fill(dss)
-        DataGridView1.DataSource = dss.Tables(0)
+        da.Fill(notesdata)
+        DataGridView1.DataSource = notesdata.Tables(0)
         Return 0
     End Function
     '---------------------------------------------------------------
@@ -782,7 +782,7 @@ Partial Public Class mainform
             conn.Open()
             cmd.ExecuteNonQuery()
             conn.Close()
-            dss.Clear()
+            notesdata.Clear()
             getdata()
         Else
             MessageBox.Show("No Notes to delete")
@@ -822,15 +822,15 @@ Partial Public Class mainform
     '------------------------------------------------------------------------------------------------------------------
 
     Public Function getreminderdata()
-        Dss1.Clear()
+        remindersdata.Clear()
         conn.ConnectionString = ASConnection
         cmd = New OleDbCommand("select * from remindertable", conn)
         conn.Open()
         cmd.ExecuteNonQuery()
         conn.Close()
         da = New OleDbDataAdapter(cmd)
-        da.Fill(Dss1)
-        DataGridView2.DataSource = Dss1.Tables(0)
+        da.Fill(remindersdata)
+        DataGridView2.DataSource = remindersdata.Tables(0)
         Return 0
     End Function
     '------------------------------------------------------------------------------------------------------------------
@@ -848,7 +848,7 @@ Partial Public Class mainform
             conn.Open()
             cmd.ExecuteNonQuery()
             conn.Close()
-            Dss1.Clear()
+            remindersdata.Clear()
             getreminderdata()
         Else
             MessageBox.Show("No Notes to delete")
@@ -1073,14 +1073,14 @@ Partial Public Class mainform
         If DataGridView2.RowCount > 0 Then
             If DataGridView2.Rows(0).Cells(5).Value.ToString = "true" Then
                 Timer5.Interval = DataGridView2.Rows(0).Cells(3).Value * 1000 * 60
-                revar = 0
+                reminderoff = 0
             Else
                 Timer5.Interval = 1000
-                revar = 1
+                reminderoff = 1
             End If
         End If
 
-        If revar = 0 Then
+        If reminderoff = 0 Then
             PopupNotifier1.Popup()
         End If
 

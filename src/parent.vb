@@ -84,12 +84,12 @@ Public Class parent
         Dim da As New OleDbDataAdapter("select * from plantable  ", db)
         ' The adapter opens and closes db itself because db is still closed here.
         da.Fill(ds, "plantable")
-        Dim r, c, f As Integer
+        Dim r, c, lastrow As Integer
         ' Records start on row 5 and headers go on row 4, so the last row is the record count plus
-        ' 4. With 3 records, f = 7 and rows 5 to 7 hold records 0 to 2. With no records the loop
+        ' 4. With 3 records, lastrow = 7 and rows 5 to 7 hold records 0 to 2. With no records the loop
         ' never runs, and the sheet gets only the title.
-        f = ds.Tables(0).Rows.Count + 4
-        For r = 5 To f
+        lastrow = ds.Tables(0).Rows.Count + 4
+        For r = 5 To lastrow
             For c = 1 To ds.Tables(0).Columns.Count
                 If r = 5 Then
                     ' Headers are written once, during the pass for row 5. Excel cells count from

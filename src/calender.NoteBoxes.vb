@@ -41,9 +41,9 @@ Partial Public Class calender
             rtx.BorderStyle = BorderStyle.Fixed3D
             rtx.Height = 18
             ' Label15 selects the week row (0 to 5) and Label4 the weekday column (0 to 6). Rows
-            ' are 80 pixels apart from a base of 20, shifted by noteoffset. For example, row 2 with
-            ' noteoffset 10 gives boxtop = 180 + 10 = 190. Column offsets are uneven (5, 120, 238, 360,
-            ' 469, 580, 695), so they are listed per case rather than computed.
+            ' are 80 pixels apart from a base of 20, shifted by noteoffset. For example, row 2
+            ' with noteoffset 10 gives boxtop = 180 + 10 = 190. Column offsets are uneven (5, 120,
+            ' 238, 360, 469, 580, 695), so they are listed per case rather than computed.
             If Label15.Text = "0" And Label4.Text = "0" Then
                 boxleft = 5
                 boxtop = 20
@@ -221,8 +221,9 @@ Partial Public Class calender
             End If
 
             ' If either label holds a value outside those ranges, no branch runs. The box then
-            ' reuses boxleft and boxtop from the previous call, because they are form fields, or (0, 0) if
-            ' nothing has set them yet. It lands on top of an earlier box instead of failing.
+            ' reuses boxleft and boxtop from the previous call, because they are form fields, or
+            ' (0, 0) if nothing has set them yet. It lands on top of an earlier box instead of
+            ' failing.
             rtx.Location = New System.Drawing.Point(boxleft, boxtop)
 
             ' The location is relative to the grid's client area, since the box becomes a child of

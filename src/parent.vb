@@ -86,8 +86,8 @@ Public Class parent
         da.Fill(ds, "plantable")
         Dim r, c, lastrow As Integer
         ' Records start on row 5 and headers go on row 4, so the last row is the record count plus
-        ' 4. With 3 records, lastrow = 7 and rows 5 to 7 hold records 0 to 2. With no records the loop
-        ' never runs, and the sheet gets only the title.
+        ' 4. With 3 records, lastrow = 7 and rows 5 to 7 hold records 0 to 2. With no records the
+        ' loop never runs, and the sheet gets only the title.
         lastrow = ds.Tables(0).Rows.Count + 4
         For r = 5 To lastrow
             For c = 1 To ds.Tables(0).Columns.Count
